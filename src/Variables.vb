@@ -240,5 +240,7 @@ Public Module Variables 'DEFINIZIONE DI TUTTE LE VARIABILI GLOBALI pubbliche
 
     Public SN As Boolean
 
+    Public language As Integer 'Lingua dei messaggi: 0 inglese
+
 
 End Module

@@ -1,0 +1,3 @@
+Public Class Form_Init
+
+End Class
