@@ -82,6 +82,10 @@ Partial Public Class Form_Unit_TRG
 
     End Sub
 
+    Private Sub Check84_CheckedChanged(sender As Object, e As EventArgs) Handles Check84.CheckedChanged
+
+    End Sub
+
     Private Sub Check83_CheckedChanged(sender As Object, e As EventArgs) Handles Check83.CheckedChanged
 
     End Sub

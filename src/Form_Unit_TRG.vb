@@ -107,7 +107,9 @@ Partial Public Class Form_Unit_TRG
         End Try
     End Sub
 
-    Private Sub Check2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Check2.CheckedChanged
+    Private Sub Check2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Check2.CheckedChanged, _
+        Check3.CheckedChanged, Check4.CheckedChanged, Check5.CheckedChanged, Check6.CheckedChanged, Check7.CheckedChanged, Check8.CheckedChanged, Check9.CheckedChanged, Check10.CheckedChanged, Check11.CheckedChanged, Check12.CheckedChanged, Check13.CheckedChanged, _
+        Check14.CheckedChanged, Check15.CheckedChanged, Check16.CheckedChanged, Check17.CheckedChanged, Check18.CheckedChanged, Check19.CheckedChanged, Check20.CheckedChanged, Check21.CheckedChanged, Check22.CheckedChanged, Check23.CheckedChanged, Check24.CheckedChanged
         Try
             If sender.CheckState = CheckState.Checked Then
                 Abilitaz_unita(sender.text) = True
@@ -115,6 +117,11 @@ Partial Public Class Form_Unit_TRG
             End If
         Catch ex As InvalidCastException
         End Try
+    End Sub
+
+    Private Sub Check_TRG_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check_TRG.CheckedChanged
+        ' The TRG battery bar shows only while its box is ticked, as on Form_units.
+        V_batt(3841).Visible = Check_TRG.Checked
     End Sub
 
 End Class
