@@ -305,7 +305,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Private plot As RectangleF
         Private xLow, xHigh, yLow, yHigh As Double
 
-        Private Sub Layout(ByVal w As Integer, ByVal h As Integer)
+        Private Sub MeasurePlot(ByVal w As Integer, ByVal h As Integer)
             plot = PlotRectangle(w, h)
             Range(Area.AxisX, True, xLow, xHigh)
             Range(Area.AxisY, False, yLow, yHigh)
@@ -353,7 +353,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
 
         Private Sub Draw(ByVal g As Graphics, ByVal w As Integer, ByVal h As Integer)
             g.Clear(BackColor)
-            Layout(w, h)
+            MeasurePlot(w, h)
             Using back As New SolidBrush(Area.BackColor)
                 g.FillRectangle(back, plot)
             End Using

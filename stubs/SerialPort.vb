@@ -34,6 +34,15 @@ Namespace Global.System.IO.Ports
             container.Add(Me)
         End Sub
 
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing AndAlso IsOpen Then
+                input.Dispose()
+                output.Dispose()
+                input = Nothing
+            End If
+            MyBase.Dispose(disposing)
+        End Sub
+
         Public ReadOnly Property IsOpen As Boolean
             Get
                 Return input IsNot Nothing

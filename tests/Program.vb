@@ -1,4 +1,5 @@
 Imports Quasano
+Imports Quasano.My
 Imports Quasano.My.MyProject
 
 ''' <summary>Starts the program's main window as its start does, on the settings a test writes.</summary>
@@ -16,12 +17,30 @@ Public Module Program
         Return lines.ToArray()
     End Function
 
-    ''' <summary>Closes the main window if open, writes init.txt (or removes it) and opens it anew.</summary>
+    ''' <summary>Ends the forms of the last start, writes init.txt (or removes it) and starts anew.</summary>
     Public Sub Restart(ByVal init As String())
-        If Application.OpenForms.OfType(Of Form_base).Any() Then Forms.Form_base.Close()
+        ' Every form of the last run goes, as at the end of a run of the program.
+        For Each defaultInstance In GetType(MyProject.MyForms).GetProperties()
+            defaultInstance.SetValue(Forms, Nothing)
+        Next
         Dim initPath = Path.Combine(Folder, "init.txt")
         If init Is Nothing Then File.Delete(initPath) Else File.WriteAllText(initPath, String.Join(vbCr, init) & vbCr)
+        ' The program's start: MyApplication makes Form_base its main form.
+        GetType(MyApplication).GetMethod("OnCreateMainForm", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(MyProject.Application, Nothing)
         Forms.Form_base.Show()
-        Application.DoEvents()
+        Windows.Forms.Application.DoEvents()
+    End Sub
+
+    ''' <summary>Raises a control's Click as a user's click does, through the handlers the program wires.</summary>
+    Public Sub Click(ByVal target As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Opens the board's port through CONNECT, picking the given port in Form_COM.</summary>
+    Public Sub Connect(ByVal port As String)
+        UI.OnForm(Of Form_COM)(Sub(f) f.ListBox1.SelectedItem = port)
+        UI.Answer("OK")
+        Forms.Form_base.RS485_ToolStrip.PerformClick()
+        UI.Pump()
     End Sub
 End Module

@@ -8,7 +8,8 @@ Imports System.Threading
 ''' </summary>
 Public Module UI
     Private ReadOnly work As New BlockingCollection(Of Action)
-    Private ReadOnly steps As New Queue(Of Func(Of Boolean))
+    Private ReadOnly steps As New Queue(Of Func(Of Action))
+    Private poster As Control
     Private ticker As Windows.Forms.Timer
 
     ''' <summary>The texts of the message boxes and dialogs answered, in order.</summary>
@@ -31,6 +32,8 @@ Public Module UI
         work.Add(Sub()
                      Try
                          If ticker Is Nothing Then
+                             poster = New Control
+                             poster.CreateControl()
                              ticker = New Windows.Forms.Timer With {.Interval = 150}
                              AddHandler ticker.Tick, AddressOf TakeStep
                              ticker.Start()
@@ -44,7 +47,7 @@ Public Module UI
                          finished.Set()
                      End Try
                  End Sub)
-        If Not finished.Wait(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("the test body did not end")
+        If Not finished.Wait(TimeSpan.FromSeconds(60)) Then Throw New TimeoutException("the test body did not end")
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
@@ -52,20 +55,16 @@ Public Module UI
     Public Sub Answer(ParamArray buttonTexts As String())
         For Each buttonText In buttonTexts
             Dim wanted As String = buttonText
-            steps.Enqueue(Function() ClickButton(wanted))
+            steps.Enqueue(Function() ButtonClick(wanted))
         Next
     End Sub
 
     ''' <summary>Queues an action on the open form of this type once it shows.</summary>
     Public Sub OnForm(Of T As Form)(ByVal act As Action(Of T))
         steps.Enqueue(Function()
-                          For Each f As Form In Application.OpenForms
-                              If TypeOf f Is T AndAlso f.Visible Then
-                                  act(DirectCast(f, T))
-                                  Return True
-                              End If
-                          Next
-                          Return False
+                          Dim shown = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                          If shown Is Nothing Then Return Nothing
+                          Return Sub() act(shown)
                       End Function)
     End Sub
 
@@ -74,27 +73,42 @@ Public Module UI
         Dim limit As Date = Date.Now.AddSeconds(seconds)
         Do Until condition()
             If Date.Now > limit Then Return False
-            Application.DoEvents()
+            Pump()
             Thread.Sleep(10)
         Loop
         Return True
     End Function
 
-    Private Sub TakeStep(ByVal sender As Object, ByVal e As EventArgs)
-        If steps.Count > 0 AndAlso steps.Peek()() Then steps.Dequeue()
+    ''' <summary>Handles the pending messages and then idles, as the program's message loop does.</summary>
+    Public Sub Pump()
+        Application.DoEvents()
+        Application.RaiseIdle(EventArgs.Empty)
     End Sub
 
-    Private Function ClickButton(ByVal wanted As String) As Boolean
+    ''' <summary>
+    ''' Posts the next step's action once its form shows, so that it runs outside this tick: a
+    ''' modal box it opens must not hold the timer.
+    ''' </summary>
+    Private Sub TakeStep(ByVal sender As Object, ByVal e As EventArgs)
+        If steps.Count = 0 Then Return
+        Dim act = steps.Peek()()
+        If act Is Nothing Then Return
+        steps.Dequeue()
+        poster.BeginInvoke(act)
+    End Sub
+
+    Private Function ButtonClick(ByVal wanted As String) As Action
         For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse()
             If Not f.Visible Then Continue For
             Dim target As Button = Controls(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Visible AndAlso b.Text.Replace("&", "") = wanted)
             If target IsNot Nothing Then
-                Seen.Add(String.Join(" ", Controls(f).Where(Function(c) TypeOf c IsNot Button AndAlso c.Text <> "").Select(Function(c) c.Text)) & " " & f.Text)
-                target.PerformClick()
-                Return True
+                ' Mono's message box draws its text itself and keeps it in a private field.
+                Dim boxText = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f)
+                Seen.Add(String.Join(" ", Controls(f).Where(Function(c) TypeOf c IsNot Button AndAlso c.Text <> "").Select(Function(c) c.Text)) & " " & f.Text & " " & boxText)
+                Return AddressOf target.PerformClick
             End If
         Next
-        Return False
+        Return Nothing
     End Function
 
     Private Iterator Function Controls(ByVal parent As Control) As IEnumerable(Of Control)

@@ -2,6 +2,19 @@ Namespace My
     Partial Friend Class MyApplication
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.Quasano.Form_base
+            AddHandler System.Windows.Forms.Application.Idle, AddressOf EnableTopForm
+        End Sub
+
+        ''' <summary>
+        ''' Under Mono a dialog shown with ShowDialog that ends by Hide leaves the form under it
+        ''' disabled: the last modal dialog still shown, or else the main window, is enabled again.
+        ''' </summary>
+        Private Sub EnableTopForm(ByVal sender As Object, ByVal e As System.EventArgs)
+            Dim top As System.Windows.Forms.Form = MainForm
+            For Each shown As System.Windows.Forms.Form In System.Windows.Forms.Application.OpenForms
+                If shown.Modal AndAlso shown.Visible Then top = shown
+            Next
+            If Not top.Enabled Then top.Enabled = True
         End Sub
     End Class
 End Namespace
