@@ -37,5 +37,6 @@ Public Class Board
     Public Sub Dispose() Implements IDisposable.Dispose
         If Not socat.HasExited Then socat.Kill()
         socat.WaitForExit()
+        File.Delete(Port)
     End Sub
 End Class

@@ -45,4 +45,82 @@ Public Class SerialTests
                    End Try
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub Reset_sends_F0_then_FF_with_the_menus_disabled_meanwhile()
+        UI.Run(Sub()
+                   Using board As New Board()
+                       Program.Restart(Program.InitLines())
+                       Program.Connect(board.Port)
+                       Dim main = Forms.Form_base
+                       Dim disabledMeanwhile As Boolean
+                       UI.OnForm(Of Form_base)(Sub(f) disabledMeanwhile = Not (f.TRIGGER.Enabled Or f.RUN.Enabled Or f.STATUS.Enabled Or f.ApriToolStripButton.Enabled))
+                       Program.Click(main.RESET)
+                       Assert.True(disabledMeanwhile)
+                       Assert.True(main.TRIGGER.Enabled AndAlso main.RUN.Enabled AndAlso main.STATUS.Enabled AndAlso main.ApriToolStripButton.Enabled)
+                       Assert.False(main.Label_msg_centrale.Visible)
+                       UI.WaitFor(Function() board.Received("FF").Count > 0, 5)
+                       Dim order = board.Commands.Where(Function(c) c.StartsWith("cmd F")).ToList()
+                       Assert.Equal({"cmd F0", "cmd FF"}, order.Select(Function(c) c.Substring(0, 6)))
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Units_show_power_and_battery_TRG_and_MOM_and_No_Signal_for_a_unit_the_board_lacks()
+        UI.Run(Sub()
+                   Using board As New Board()
+                       Program.Restart(Program.InitLines(geofoni:=26))
+                       Program.Connect(board.Port)
+                       Dim texts As New Dictionary(Of Integer, String)
+                       Dim bars As New Dictionary(Of Integer, Color)
+                       Dim mom, trgShown As Integer
+                       ' The first poll ends with unit 26, which the board lacks.
+                       UI.OnForm(Of Form_units)(Sub(f)
+                                                    For Each k In {1, 7, 24, 25}
+                                                        texts(k) = unita(k).Text.Trim()
+                                                        bars(k) = V_batt(k).ForeColor
+                                                    Next
+                                                    mom = f.barra_MOM.Value
+                                                    f.Check_TRG.Checked = True
+                                                    trgShown = If(V_batt(3841).Visible, 1, 0)
+                                                End Sub, Function(f) unita(26).Text.Contains("No Signal"))
+                       UI.OnForm(Of Form_units)(Sub(f) f.OK.PerformClick(), Function(f) unita(3841).Text.StartsWith("TRG") AndAlso Not unita(3841).Text.Contains("No Signal") AndAlso board.Received("30").Any(Function(c) c.Contains("unit 3841")))
+                       Program.Click(Forms.Form_base.STATUS)
+                       Assert.Equal("1", texts(1))
+                       Assert.Equal(Color.Green, bars(1))
+                       Assert.Equal("7   week", texts(7))
+                       Assert.Equal(Color.Red, bars(7))
+                       Assert.Equal("25 No Signal", texts(25))
+                       Assert.Equal(CInt(415 * (400 - 300) / 115), mom)
+                       Assert.Equal(1, trgShown)
+                       Assert.True(board.Received("20").Any(Function(c) c.Contains("unit 2561")))
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Radio_frequency_label_opens_the_choice_which_sends_E0_with_the_offset()
+        UI.Run(Sub()
+                   Using board As New Board()
+                       Program.Restart(Program.InitLines())
+                       Program.Connect(board.Port)
+                       Dim shown As String = ""
+                       UI.OnForm(Of Form_units)(Sub(f) Program.Click(f.Label_freq))
+                       UI.OnForm(Of Form_frequenze_RX)(Sub(f)
+                                                           f.RadioButton_2450.Checked = True
+                                                           f.Button1.PerformClick()
+                                                       End Sub)
+                       UI.Answer("OK")
+                       UI.OnForm(Of Form_units)(Sub(f)
+                                                    shown = f.Label_freq.Text
+                                                    f.OK.PerformClick()
+                                                End Sub, Function(f) Not Windows.Forms.Application.OpenForms.OfType(Of Form_frequenze_RX).Any(Function(x) x.Visible))
+                       Program.Click(Forms.Form_base.STATUS)
+                       Assert.Equal("2.45 GHz", shown)
+                       Assert.Contains(UI.Seen, Function(s) s.Contains("Radio Frequency Set"))
+                       Assert.Contains("cmd E0 unit 0 word 50", board.Received("E0"))
+                   End Using
+               End Sub)
+    End Sub
 End Class

@@ -59,11 +59,11 @@ Public Module UI
         Next
     End Sub
 
-    ''' <summary>Queues an action on the open form of this type once it shows.</summary>
-    Public Sub OnForm(Of T As Form)(ByVal act As Action(Of T))
+    ''' <summary>Queues an action on the open form of this type once it shows (and is ready).</summary>
+    Public Sub OnForm(Of T As Form)(ByVal act As Action(Of T), Optional ByVal ready As Func(Of T, Boolean) = Nothing)
         steps.Enqueue(Function()
                           Dim shown = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                          If shown Is Nothing Then Return Nothing
+                          If shown Is Nothing OrElse (ready IsNot Nothing AndAlso Not ready(shown)) Then Return Nothing
                           Return Sub() act(shown)
                       End Function)
     End Sub
