@@ -249,6 +249,15 @@ Public Class Form_base
         aggiorna_numero_canali()
     End Sub
 
+    Private Sub Form_base_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        ' Under Mono the buttons made visible in Load stay behind the tool strip they lie on.
+        Dim onStrip(Controls.Count - 1) As Control
+        Controls.CopyTo(onStrip, 0)
+        For Each c As Control In onStrip
+            If c IsNot ToolStrip1 AndAlso c.Bounds.IntersectsWith(ToolStrip1.Bounds) Then c.BringToFront()
+        Next
+    End Sub
+
     Public Sub SerialPort1_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
         ' SerialPort raises DataReceived on a worker thread, so this handler only sets a flag. The
         ' polling loop in Read_Nbytes_DoWork picks it up, and no control is touched from here.
