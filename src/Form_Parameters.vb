@@ -146,10 +146,12 @@ Public Class Form_Parameters
     End Sub
 
     Private Sub NumericUpDown_Fs_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_Fs.ValueChanged
-
+        ' Under Mono the spinner's arrows raise no MouseDown, only ValueChanged. The values set
+        ' before the form shows are the start's own.
+        If Visible Then NumericUpDown_Fs_MouseDown(sender, Nothing)
     End Sub
 
     Private Sub NumericUpDown_N_ValueChanged(sender As System.Object, e As System.EventArgs) Handles NumericUpDown_N.ValueChanged
-
+        If Visible Then NumericUpDown_N_MouseDown(sender, Nothing)
     End Sub
 End Class

@@ -119,7 +119,7 @@ Public Class SerialTests
                        Program.Click(Forms.Form_base.STATUS)
                        Assert.Equal("2.45 GHz", shown)
                        Assert.Contains(UI.Seen, Function(s) s.Contains("Radio Frequency Set"))
-                       Assert.Contains("cmd E0 unit 0 word 50", board.Received("E0"))
+                       Assert.Contains(board.Received("E0"), Function(c) c.StartsWith("cmd E0 unit 0 word 50 "))
                    End Using
                End Sub)
     End Sub

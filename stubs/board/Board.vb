@@ -38,7 +38,7 @@ Module Board
     Private Sub Handle(ByVal c As Byte())
         Dim unit = c(0) * 256 + c(1)
         Dim word = c(5) * 256 + c(6)
-        Console.Error.WriteLine("cmd {0:X2} unit {1} word {2}", c(31), unit, word)
+        Console.Error.WriteLine("cmd {0:X2} unit {1} word {2} type {3}", c(31), unit, word, c(10))
         Select Case c(31)
             Case &H10
                 Reply(programmed \ 256, programmed Mod 256)
