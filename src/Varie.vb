@@ -115,17 +115,16 @@ Module Varie
                     End If
                 Else
                     ' Filter reads x_f at indexes below camp, so samples must be filtered in
-                    ' ascending order. The history it sees is the value stored after the fase
-                    ' multiplier.
+                    ' ascending order. x_f keeps the filter's own output as its history; the fase
+                    ' multiplier goes only on the stored trace.
                     For camp = 1 To N_samples
                         x_f(camp) = Filter(camp)
-                        x_f(camp) = fase(canali - 1) * (x_f(camp))
                         If (Stacking <> True) Then
-                            Table_trg(canali - 1, camp - 1) = x_f(camp)
+                            Table_trg(canali - 1, camp - 1) = fase(canali - 1) * x_f(camp)
                         Else
                             ' With Stacking on, each shot is added to the sum already in Table_trg
                             ' instead of replacing it.
-                            Table_trg(canali - 1, camp - 1) = Table_trg(canali - 1, camp - 1) + x_f(camp)
+                            Table_trg(canali - 1, camp - 1) = Table_trg(canali - 1, camp - 1) + fase(canali - 1) * x_f(camp)
                         End If
                     Next camp
                     If (SN = True) Then calcola_SN(N_samples)

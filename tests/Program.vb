@@ -17,23 +17,33 @@ Public Module Program
         Return lines.ToArray()
     End Function
 
-    ''' <summary>Ends the forms of the last start, writes init.txt (or removes it) and starts anew.</summary>
+    ''' <summary>Writes init.txt (or removes it) and starts the program anew.</summary>
     Public Sub Restart(ByVal init As String())
-        ' Every form of the last run goes, as at the end of a run of the program.
+        Dim initPath = Path.Combine(Folder, "init.txt")
+        If init Is Nothing Then File.Delete(initPath) Else File.WriteAllText(initPath, String.Join(vbCr, init) & vbCr)
+        Reopen()
+    End Sub
+
+    ''' <summary>Ends the forms of the last start and starts the program on the files it left.</summary>
+    Public Sub Reopen()
         For Each defaultInstance In GetType(MyProject.MyForms).GetProperties()
             defaultInstance.SetValue(Forms, Nothing)
         Next
-        Dim initPath = Path.Combine(Folder, "init.txt")
-        If init Is Nothing Then File.Delete(initPath) Else File.WriteAllText(initPath, String.Join(vbCr, init) & vbCr)
         ' The program's start: MyApplication makes Form_base its main form.
         GetType(MyApplication).GetMethod("OnCreateMainForm", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(MyProject.Application, Nothing)
         Forms.Form_base.Show()
-        Windows.Forms.Application.DoEvents()
+        UI.Pump()
     End Sub
 
     ''' <summary>Raises a control's Click as a user's click does, through the handlers the program wires.</summary>
     Public Sub Click(ByVal target As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>A click as the mouse gives it: Click, then MouseClick, which some of the program's buttons handle.</summary>
+    Public Sub MouseClick(ByVal target As Control)
+        Click(target)
+        GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
     End Sub
 
     ''' <summary>Opens the board's port through CONNECT, picking the given port in Form_COM.</summary>
