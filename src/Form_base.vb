@@ -36,9 +36,10 @@ Public Class Form_base
 
         sDir = System.AppDomain.CurrentDomain.BaseDirectory
 
-        ' MkDir raises IOException when the Data folder already exists, and that case is ignored.
+        ' MkDir raises IOException when the data folder already exists, and that case is ignored.
+        ' The name is the one that every path to it uses.
         Try
-            MkDir(sDir & "Data")
+            MkDir(sDir & "data")
         Catch io As System.IO.IOException
 
         End Try
@@ -808,7 +809,7 @@ L2:
 
         sDir = System.AppDomain.CurrentDomain.BaseDirectory
 
-        ' This is the Data folder made at load; Windows paths ignore case.
+        ' This is the data folder made at load.
         SaveFileDialog.InitialDirectory = sDir & "data"
         SaveFileDialog.Filter = "all files *.jpg|*.jpg" 'Specify files that can be opened.
         SaveFileDialog.Title = "Save in ipg format"

@@ -29,6 +29,10 @@ Public Module Program
         For Each defaultInstance In GetType(MyProject.MyForms).GetProperties()
             defaultInstance.SetValue(Forms, Nothing)
         Next
+        ' A new process begins with the globals unset; the arrays are left as they are.
+        For Each variable In GetType(Variables).GetFields()
+            If Not variable.FieldType.IsArray Then variable.SetValue(Nothing, Nothing)
+        Next
         ' The program's start: MyApplication makes Form_base its main form.
         GetType(MyApplication).GetMethod("OnCreateMainForm", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(MyProject.Application, Nothing)
         Forms.Form_base.Show()

@@ -11,7 +11,7 @@ Public Class StartTests
                    Assert.Equal("4000", Forms.Form_base.Label_Fs.Text)
                    Assert.Equal("512", Forms.Form_base.Label_Samples.Text)
                    Assert.Equal("12", Forms.Form_base.TextBox_geofoni.Text)
-                   Assert.True(Directory.Exists(Path.Combine(Program.Folder, "Data")))
+                   Assert.True(Directory.Exists(Path.Combine(Program.Folder, "data")))
 
                    Program.Restart(Nothing)
                    Assert.Equal("2000", Forms.Form_base.Label_Fs.Text)

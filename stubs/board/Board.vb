@@ -53,6 +53,7 @@ Module Board
                 rate = 16000 >> (c(5) - 1)
                 samples = 32 << c(6)
                 If c(31) = &H50 Then
+                    If Not units.Contains(unit) Then Return  ' no such master board
                     Thread.Sleep(1000 * samples \ rate)
                     shot += 1
                     Reply(0, 0, 0)
