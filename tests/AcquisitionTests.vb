@@ -41,4 +41,126 @@ Public Class AcquisitionTests
                    End Using
                End Sub)
     End Sub
+
+    ''' <summary>The values of a channel as data_trigger.txt holds them, one a line after its "Canale numero" line.</summary>
+    Private Shared Function Channel(ByVal lines As String(), ByVal k As Integer) As Double()
+        Dim at = Array.IndexOf(lines, "Canale numero " & k)
+        Return lines.Skip(at + 1).TakeWhile(Function(l) Not l.StartsWith("Canale")).Select(Function(l) Val(l.Trim(" "c, ","c))).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub Stacking_adds_each_kept_shot_takes_a_rejected_one_back_and_writes_the_sum()
+        UI.Run(Sub()
+                   Using board As New Board()
+                       Program.Restart(Program.InitLines())
+                       Program.Connect(board.Port)
+                       Dim main = Forms.Form_base
+                       UI.Answer("Yes")
+                       Program.Click(main.STACKING)
+                       Assert.True(Stacking)
+
+                       Dim kept(239) As Double
+                       UI.OnForm(Of Form_geometry)(Sub(f) f.Button_SHOT.PerformClick())
+                       UI.OnForm(Of Form_dialog)(Sub(f)
+                                                     For k = 0 To 239
+                                                         kept(k) = Table_trg(0, k)
+                                                     Next
+                                                     f.Button_ADD.PerformClick()
+                                                 End Sub)
+                       UI.Answer("Yes")
+                       UI.OnForm(Of Form_dialog)(Sub(f) f.Button_reject.PerformClick())
+                       UI.Answer("Yes")
+                       UI.OnForm(Of Form_base)(Sub(f) f.Button_Exit_Trigger.PerformClick(), Function(f) board.Received("52").Count = 3)
+                       UI.Answer("No", "Yes")
+                       Program.Click(main.TRIGGER)
+                       Assert.True(UI.WaitFor(Function() UI.Seen.Where(Function(s) s.Contains("Are You Sure ?")).Count() = 3, 40))
+                       Assert.False(Stacking)
+                       ' The second shot came back out: the sum written is the first shot.
+                       Dim written = Channel(File.ReadAllLines(Path.Combine(DataFolder, "data_trigger.txt")), 1)
+                       Assert.NotEqual(0, kept(100))
+                       For k = 0 To 239
+                           Assert.InRange(written(k), kept(k) - 1, kept(k) + 1)
+                       Next
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Go_running_plots_each_cycle_until_stop_and_says_no_response_when_the_board_is_silent()
+        UI.Run(Sub()
+                   Dim main As Form_base
+                   Using board As New Board()
+                       Program.Restart(Program.InitLines(geofoni:=2, FsRunning:=1000, samplesRunning:=512))
+                       Program.Connect(board.Port)
+                       main = Forms.Form_base
+                       Program.Click(main.RUN)
+                       Assert.True(UI.WaitFor(Function() board.Received("50").Count >= 2 AndAlso main.Chart1.Series(1).Points.Count > 0, 20))
+                       Assert.Equal("ACQUISITION", main.Label_messaggi.Text)
+                       Assert.Equal(480, main.Chart1.Series(0).Points.Count)
+                       Assert.StartsWith("cmd 50 unit 1 word 1284 type 0", board.Received("50")(0))
+                       Program.Click(main.ALT)
+                       Dim cycles = board.Received("50").Count
+                       Assert.True(UI.WaitFor(Function() board.Received("01").Count > 0 AndAlso Not main.Timer_running.Enabled, 8))
+                       Assert.InRange(board.Received("50").Count, cycles, cycles + 1)
+                       Assert.True(main.RUN.Visible)
+                   End Using
+                   Using silent As New Board(units:="2-24")
+                       Program.Restart(Program.InitLines())
+                       Program.Connect(silent.Port)
+                       main = Forms.Form_base
+                       Program.Click(main.RUN)
+                       Assert.True(UI.WaitFor(Function() main.Label_messaggi.Text = "NO RESPONSE", 20))
+                       Program.Click(main.ALT)
+                       UI.WaitFor(Function() Not main.Timer_running.Enabled, 5)
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Passive_records_each_acquisition_to_files_and_says_how_many()
+        UI.Run(Sub()
+                   Using board As New Board()
+                       Program.Restart(Program.InitLines(geofoni:=2))
+                       Program.Connect(board.Port)
+                       Dim name = "pas" & Date.Now.Ticks
+                       Dim said As String = ""
+                       Program.Click(Forms.Form_base.ENUMERATION)
+                       Dim passive = Forms.Form_Passive
+                       passive.TextBox_N_acq.Text = "2"
+                       passive.TextBox_N_volte_passivo.Text = name
+                       UI.OnForm(Of Form_Fine_processo)(Sub(f)
+                                                            said = f.Label2.Text
+                                                            f.Button1.PerformClick()
+                                                        End Sub)
+                       passive.Button2.PerformClick()
+                       Assert.Equal("2 files have been recorded", said)
+                       Assert.Equal(2, board.Received("50").Count)
+                       For k = 1 To 2
+                           Assert.True(File.Exists(Path.Combine(DataFolder, name & k & ".sgy")))
+                           Assert.False(File.Exists(Path.Combine(DataFolder, name & k & ".sg2")))
+                       Next
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Geometry_sets_spacing_shot_position_and_channel_units_and_saves_them()
+        UI.Run(Sub()
+                   Program.Restart(Program.InitLines(geofoni:=4))
+                   UI.OnForm(Of Form_geometry)(Sub(f)
+                                                   f.Button2.PerformClick()
+                                                   f.Button_ds.PerformClick()
+                                                   f.Button3.PerformClick()
+                                               End Sub)
+                   UI.OnForm(Of Form_Ordinamento)(Sub(f)
+                                                      f.TextBox3.Text = "30"
+                                                      f.Button_OK.PerformClick()
+                                                  End Sub)
+                   UI.OnForm(Of Form_geometry)(Sub(f) f.Button_EXIT.PerformClick(), Function(f) f.Enabled)
+                   Program.Click(Forms.Form_base.PictureBox_geometry)
+                   Dim init = File.ReadAllText(Path.Combine(Program.Folder, "init.txt")).Split(vbCr)
+                   Assert.Equal({"2.1", "0.05"}, {init(4), init(5)})
+                   Assert.Equal("30", init(22 + 3))
+               End Sub)
+    End Sub
 End Class
