@@ -1319,12 +1319,12 @@ L2:
 
             Geofoni = TextBox_geofoni.Text
             NumericUpDown_Geophones.Value = Geofoni
+            aggiorna_numero_canali()
         Else
             ' Clearing the text fires the handler once more. An empty box is non-numeric and is
             ' left empty.
             TextBox_geofoni.Text = ""
         End If
-        aggiorna_numero_canali()
 
         Exit Sub
 L0:
@@ -1384,10 +1384,9 @@ L0:
         aggiorna_numero_canali()
 
 
-        If inizio_unit > 48 Then Exit Sub
-
         ' Geofono is handled as indicators 1 to 48. All of them are hidden, then the first Geofoni
         ' are shown again.
+        If Geofoni > 48 Then Exit Sub
         For num_unita = 1 To 48
             Geofono(num_unita).Visible = False
         Next
@@ -1399,7 +1398,9 @@ L0:
     End Sub
 
     Private Sub NumericUpDown_Geophones_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_Geophones.ValueChanged
-
+        ' Under Mono the spinner's arrows raise no MouseDown, only ValueChanged. The value that
+        ' the designer sets comes before the form shows.
+        If Visible Then NumericUpDown_Geophones_MouseDown(sender, Nothing)
     End Sub
 
 

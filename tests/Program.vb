@@ -41,13 +41,21 @@ Public Module Program
 
     ''' <summary>Raises a control's Click as a user's click does, through the handlers the program wires.</summary>
     Public Sub Click(ByVal target As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, New Object() {EventArgs.Empty})
+        Raise(target, "OnClick", EventArgs.Empty)
     End Sub
 
     ''' <summary>A click as the mouse gives it: Click, then MouseClick, which some of the program's buttons handle.</summary>
-    Public Sub MouseClick(ByVal target As Control)
+    Public Sub MouseClick(ByVal target As Control, Optional ByVal x As Integer = 5, Optional ByVal y As Integer = 5)
         Click(target)
-        GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+        Raise(target, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, x, y, 0))
+    End Sub
+
+    Public Sub MouseMove(ByVal target As Control, ByVal x As Integer, ByVal y As Integer)
+        Raise(target, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, x, y, 0))
+    End Sub
+
+    Private Sub Raise(ByVal target As Control, ByVal method As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, New Object() {e})
     End Sub
 
     ''' <summary>Opens the board's port through CONNECT, picking the given port in Form_COM.</summary>
