@@ -11,12 +11,6 @@ Public Class ChartTests
         Return name
     End Function
 
-    Private Shared Sub Open(ByVal file As String)
-        Forms.Form_base.OpenFileDialog1.FileName = file
-        UI.Answer("Open")
-        Forms.Form_base.ApriToolStripButton.PerformClick()
-    End Sub
-
     ''' <summary>A SEG-2 file laid out as recupera_file_sg2 reads it: 2 traces of 3 floats, 1 ms, receivers at 0 and 2 m.</summary>
     Private Shared Function Seg2() As String
         Dim bytes As New List(Of Byte)(New Byte(39) {})
@@ -48,12 +42,12 @@ Public Class ChartTests
                    Program.Restart(Program.InitLines())
                    Dim main = Forms.Form_base
                    Dim txt = Recording()
-                   Open(txt)
+                   Program.Open(txt)
                    Assert.Equal({"1000", "4", "0.004", "2", Path.GetFileName(txt)}, {main.Label_Fs.Text, main.Label_Samples.Text, main.Label_Duration.Text, main.TextBox_geofoni.Text, main.Label_file_loaded.Text})
                    Assert.Equal(4, main.Chart1.Series(1).Points.Count)
                    Assert.Equal(20, Table_trg(1, 1))
 
-                   Open(Seg2())
+                   Program.Open(Seg2())
                    Assert.Equal({"1000", "3", "2"}, {main.Label_Fs.Text, main.Label_Samples.Text, main.TextBox_geofoni.Text})
                    Assert.Equal({1.5F, -2, 3.25F, 0.5F, 4, -1}, {Table_trg(0, 0), Table_trg(0, 1), Table_trg(0, 2), Table_trg(1, 0), Table_trg(1, 1), Table_trg(1, 2)})
                    Assert.Equal(2, dist_tra_geofoni)
@@ -66,7 +60,7 @@ Public Class ChartTests
     Public Sub Chart_save_writes_the_chart_as_a_JPEG_where_the_dialog_says()
         UI.Run(Sub()
                    Program.Restart(Program.InitLines())
-                   Open(Recording())
+                   Program.Open(Recording())
                    Dim name = Path.Combine(Program.Folder, "data", "chart" & Date.Now.Ticks & ".jpg")
                    Forms.Form_base.SaveFileDialog.FileName = name
                    UI.Answer("Save")
@@ -86,7 +80,7 @@ Public Class ChartTests
                    Dim output = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
                    Dim before = If(Directory.Exists(output), Directory.GetFiles(output).Length, 0)
                    Program.Restart(Program.InitLines())
-                   Open(Recording())
+                   Program.Open(Recording())
                    UI.Answer("OK")
                    Forms.Form_base.StampaToolStripButton.PerformClick()
                    Assert.True(UI.WaitFor(Function() Directory.Exists(output) AndAlso Directory.GetFiles(output, "*.pdf").Length > before, 30), String.Join(";", UI.Seen))
@@ -97,7 +91,7 @@ Public Class ChartTests
     Public Sub Gain_auto_and_track_bar_replot_the_traces_and_graph_clear_empties_them()
         UI.Run(Sub()
                    Program.Restart(Program.InitLines())
-                   Open(Recording())
+                   Program.Open(Recording())
                    Dim main = Forms.Form_base
                    ' Trace 2 spans -10 to 20 over samples 1 to 3: AUTO fills its 10000-wide lane.
                    main.ToolStripButton_auto.PerformClick()
@@ -136,7 +130,7 @@ Public Class ChartTests
         UI.Run(Sub()
                    Program.Restart(Program.InitLines())
                    Dim main = Forms.Form_base
-                   Open(Recording())
+                   Program.Open(Recording())
                    UI.OnForm(Of Form_Init)(Sub(f) f.Button_cursor.PerformClick())
                    UI.Answer("OK")
                    Program.Click(main.INIT_PAR)

@@ -65,4 +65,11 @@ Public Module Program
         Forms.Form_base.RS485_ToolStrip.PerformClick()
         UI.Pump()
     End Sub
+
+    ''' <summary>Opens a recording through the main window's Open button and its file dialog.</summary>
+    Public Sub Open(ByVal file As String)
+        Forms.Form_base.OpenFileDialog1.FileName = file
+        UI.Answer("Open")
+        Forms.Form_base.ApriToolStripButton.PerformClick()
+    End Sub
 End Module

@@ -17,9 +17,7 @@ Public Class SpectrumTests
                        Next
                    Next
                    File.WriteAllLines(name, lines)
-                   Forms.Form_base.OpenFileDialog1.FileName = name
-                   UI.Answer("Open")
-                   Forms.Form_base.ApriToolStripButton.PerformClick()
+                   Program.Open(name)
 
                    Dim readout As String = ""
                    Dim peakPixel As PointF
