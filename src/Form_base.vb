@@ -1398,9 +1398,9 @@ L0:
     End Sub
 
     Private Sub NumericUpDown_Geophones_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_Geophones.ValueChanged
-        ' Under Mono the spinner's arrows raise no MouseDown, only ValueChanged. The value that
-        ' the designer sets comes before the form shows.
-        If Visible Then NumericUpDown_Geophones_MouseDown(sender, Nothing)
+        ' Under Mono the spinner's arrows raise no MouseDown, only ValueChanged. The designer's
+        ' value comes before the form shows; Load and the count box set it from Geofoni.
+        If Visible AndAlso NumericUpDown_Geophones.Value <> Geofoni Then NumericUpDown_Geophones_MouseDown(sender, Nothing)
     End Sub
 
 

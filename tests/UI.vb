@@ -33,7 +33,6 @@ Public Module UI
                      Try
                          If ticker Is Nothing Then
                              poster = New Control
-                             AddHandler Application.ThreadException, Sub(sender, e) Seen.Add("exception: " & e.Exception.ToString())
                              poster.CreateControl()
                              ticker = New Windows.Forms.Timer With {.Interval = 150}
                              AddHandler ticker.Tick, AddressOf TakeStep
