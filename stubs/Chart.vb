@@ -184,11 +184,23 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Public Property YValues As Double()
     End Class
 
+    ''' <summary>A series' points; adding or clearing them redraws the chart that shows the series.</summary>
     Public Class DataPointCollection
-        Inherits List(Of DataPoint)
+        Inherits ObjectModel.Collection(Of DataPoint)
+        Friend Chart As Chart
 
         Public Sub AddXY(ByVal xValue As Object, ByVal yValue As Object)
             Add(New DataPoint With {.XValue = CDbl(xValue), .YValues = New Double() {CDbl(yValue)}})
+        End Sub
+
+        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As DataPoint)
+            MyBase.InsertItem(index, item)
+            Chart?.Invalidate()
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            Chart?.Invalidate()
         End Sub
     End Class
 
@@ -201,6 +213,21 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
 
         Public Sub New(ByVal name As String)
             Me.Name = name
+        End Sub
+    End Class
+
+    ''' <summary>The chart's series; a series added here knows the chart that shows its points.</summary>
+    Public Class SeriesCollection
+        Inherits ObjectModel.Collection(Of Series)
+        Private ReadOnly owner As Chart
+
+        Friend Sub New(ByVal owner As Chart)
+            Me.owner = owner
+        End Sub
+
+        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As Series)
+            item.Points.Chart = owner
+            MyBase.InsertItem(index, item)
         End Sub
     End Class
 
@@ -251,7 +278,8 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             Using document As New PrintDocument
                 AddHandler document.PrintPage, Sub(sender, e)
                                                    Using picture As Bitmap = owner.Render()
-                                                       e.Graphics.DrawImage(picture, e.MarginBounds.Location)
+                                                       Dim scale As Single = Math.Min(1, Math.Min(e.MarginBounds.Width / picture.Width, e.MarginBounds.Height / picture.Height))
+                                                       e.Graphics.DrawImage(picture, e.MarginBounds.X, e.MarginBounds.Y, picture.Width * scale, picture.Height * scale)
                                                    End Using
                                                End Sub
                 If showPrintDialog Then
@@ -269,7 +297,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Implements ISupportInitialize
 
         Public ReadOnly Property ChartAreas As New List(Of ChartArea)
-        Public ReadOnly Property Series As New List(Of Series)
+        Public ReadOnly Property Series As SeriesCollection
         Public ReadOnly Property Legends As New List(Of Legend)
         Public ReadOnly Property BorderSkin As New BorderSkin
         Public ReadOnly Property Printing As PrintingManager
@@ -283,6 +311,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
 
         Public Sub New()
             Printing = New PrintingManager(Me)
+            Series = New SeriesCollection(Me)
             BackColor = Color.White
             SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
         End Sub

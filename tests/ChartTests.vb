@@ -36,6 +36,17 @@ Public Class ChartTests
         Return name
     End Function
 
+    ''' <summary>A digest of the control's pixels as the screen shows them once pending messages are handled.</summary>
+    Private Shared Function OnScreen(ByVal target As Control) As String
+        UI.Pump()
+        Dim area = Rectangle.Intersect(target.RectangleToScreen(target.ClientRectangle), Screen.PrimaryScreen.Bounds)
+        Using shot As New Bitmap(area.Width, area.Height), g = Graphics.FromImage(shot), png As New MemoryStream
+            g.CopyFromScreen(area.Location, Point.Empty, area.Size)
+            shot.Save(png, Imaging.ImageFormat.Png)
+            Return Convert.ToBase64String(Security.Cryptography.MD5.Create().ComputeHash(png.ToArray()))
+        End Using
+    End Function
+
     <Fact>
     Public Sub Open_loads_and_plots_a_txt_recording_and_a_SEG2_file()
         UI.Run(Sub()
@@ -84,6 +95,17 @@ Public Class ChartTests
                    UI.Answer("OK")
                    Forms.Form_base.StampaToolStripButton.PerformClick()
                    Assert.True(UI.WaitFor(Function() Directory.Exists(output) AndAlso Directory.GetFiles(output, "*.pdf").Length > before, 30), String.Join(";", UI.Seen))
+                   ' The page as an image: the chart is drawn whole, its second trace in the
+                   ' page's right half and nothing cut at the page's right margin.
+                   Dim pdf = Directory.GetFiles(output, "*.pdf").OrderBy(Function(f) File.GetLastWriteTime(f)).Last()
+                   Dim png = Path.Combine(output, "page.png")
+                   Assert.True(UI.WaitFor(Function() Process.Start("gs", "-q -dNOPAUSE -dBATCH -sDEVICE=pnggray -r40 -sOutputFile=" & png & " " & pdf).WaitForExit(20000) AndAlso File.Exists(png)))
+                   Using page As New Bitmap(png)
+                       Dim inked = Enumerable.Range(0, page.Width).Where(Function(x) Enumerable.Range(0, page.Height).Any(Function(y) page.GetPixel(x, y).R < 250)).ToList()
+                       File.Delete(png)
+                       Assert.Contains(inked, Function(x) x > page.Width / 2)
+                       Assert.True(inked.Max() < page.Width - 20, "drawn up to column " & inked.Max() & " of " & page.Width)
+                   End Using
                End Sub)
     End Sub
 
@@ -96,12 +118,17 @@ Public Class ChartTests
                    ' Trace 2 spans -10 to 20 over samples 1 to 3: AUTO fills its 10000-wide lane.
                    main.ToolStripButton_auto.PerformClick()
                    Assert.Equal(20 * 20000 / (30 * 2) + 5000, main.Chart1.Series(1).Points(1).XValue, 2)
+                   ' Each change of gain shows on the screen at once.
+                   Dim shown = OnScreen(main.Chart1)
                    main.TrackBar_gain.Value = 2000
                    Program.MouseClick(main.TrackBar_gain)
                    Assert.Equal(20 * 2 / 1000 + 5000, main.Chart1.Series(1).Points(1).XValue, 2)
                    Assert.False(main.ToolStripButton_auto.Checked)
+                   Assert.NotEqual(shown, OnScreen(main.Chart1))
+                   shown = OnScreen(main.Chart1)
                    main.Button_Clear.PerformClick()
                    Assert.Equal(0, main.Chart1.Series(0).Points.Count + main.Chart1.Series(1).Points.Count)
+                   Assert.NotEqual(shown, OnScreen(main.Chart1))
                End Sub)
     End Sub
 
