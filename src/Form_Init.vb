@@ -36,7 +36,7 @@ Public Class Form_Init
     Private Sub Button_OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_OK.Click
         Fs_running = ComboBox_Fs_running.Text
         N_samples_running = ComboBox_N_running.Text
-        Num_sch_master = TextBox_master.Text
+        If IsNumeric(TextBox_master.Text) Then Num_sch_master = TextBox_master.Text
         TRG_corr_16000 = NumericUpDown_corr_16000.Value
         TRG_corr_8000 = NumericUpDown_corr_8000.Value
         TRG_corr_4000 = NumericUpDown_corr_4000.Value

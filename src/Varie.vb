@@ -1228,6 +1228,7 @@ fase_default:
         trigger_type = 0
         graph_y_offset = 0
         altezza_grafico = 800
+        FREQUENZA_RX = 2400
         Dim geof As Integer
         For geof = 1 To 48
             Geofono(geof).Text = CStr(geof)

@@ -32,6 +32,14 @@ Public Class InitTests
                    Assert.Equal({4000, 512, 1, 2}, {Fs_running, N_samples_running, Background_color, line_color})
                    Assert.Equal("3", Num_sch_master)
                    Assert.True(Grid)
+
+                   ' A master that is no number keeps the previous one.
+                   UI.OnForm(Of Form_Init)(Sub(f)
+                                               f.TextBox_master.Text = "x"
+                                               f.Button_OK.PerformClick()
+                                           End Sub)
+                   Program.Click(Forms.Form_base.INIT_PAR)
+                   Assert.Equal("3", Num_sch_master)
                End Sub)
     End Sub
 
@@ -51,6 +59,10 @@ Public Class InitTests
                        Program.Click(Forms.Form_base.INIT_PAR)
                        Assert.Contains(UI.Seen, Function(s) s.Contains("Password NOT Correct"))
                        Assert.False(Windows.Forms.Application.OpenForms.OfType(Of Form_CODE).Any())
+                       ' Password hid Init PAR; it opens again.
+                       UI.Pump()
+                       UI.OnForm(Of Form_Init)(Sub(f) f.Close())
+                       Program.Click(Forms.Form_base.INIT_PAR)
 
                        ' Behind the password, as Password opens it for its own entry.
                        Dim code = Forms.Form_CODE

@@ -103,10 +103,15 @@ Public Class SerialTests
     Public Sub Radio_frequency_label_opens_the_choice_which_sends_E0_with_the_offset()
         UI.Run(Sub()
                    Using board As New Board()
-                       Program.Restart(Program.InitLines())
+                       ' A first start, with no init.txt.
+                       Program.Restart(Nothing)
                        Program.Connect(board.Port)
+                       Dim first As String = ""
                        Dim shown As String = ""
-                       UI.OnForm(Of Form_units)(Sub(f) Program.Click(f.Label_freq))
+                       UI.OnForm(Of Form_units)(Sub(f)
+                                                    first = f.Label_freq.Text
+                                                    Program.Click(f.Label_freq)
+                                                End Sub)
                        UI.OnForm(Of Form_frequenze_RX)(Sub(f)
                                                            f.RadioButton_2450.Checked = True
                                                            f.Button1.PerformClick()
@@ -117,7 +122,7 @@ Public Class SerialTests
                                                     f.OK.PerformClick()
                                                 End Sub, Function(f) Not Windows.Forms.Application.OpenForms.OfType(Of Form_frequenze_RX).Any(Function(x) x.Visible))
                        Program.Click(Forms.Form_base.STATUS)
-                       Assert.Equal("2.45 GHz", shown)
+                       Assert.Equal({"2.4 GHz", "2.45 GHz"}, {first, shown})
                        Assert.Contains(UI.Seen, Function(s) s.Contains("Radio Frequency Set"))
                        Assert.Contains(board.Received("E0"), Function(c) c.StartsWith("cmd E0 unit 0 word 50 "))
                    End Using

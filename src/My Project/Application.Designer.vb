@@ -7,12 +7,14 @@ Namespace My
 
         ''' <summary>
         ''' Under Mono a dialog shown with ShowDialog that ends by Hide leaves the form under it
-        ''' disabled: the last modal dialog still shown, or else the main window, is enabled again.
+        ''' disabled: the last modal dialog still shown, or else the main window, is enabled again,
+        ''' and so is each hidden form, to be shown again.
         ''' </summary>
         Private Sub EnableTopForm(ByVal sender As Object, ByVal e As System.EventArgs)
             Dim top As System.Windows.Forms.Form = MainForm
             For Each shown As System.Windows.Forms.Form In System.Windows.Forms.Application.OpenForms
                 If shown.Modal AndAlso shown.Visible Then top = shown
+                If Not shown.Visible Then shown.Enabled = True
             Next
             If Not top.Enabled Then top.Enabled = True
         End Sub
