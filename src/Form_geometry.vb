@@ -359,6 +359,7 @@ Errore:
         ' is redrawn at its old place.
         If (IsNumeric(TextBox_distance.Text)) Then
             shot_pos = TextBox_distance.Text
+            Label_distance.Text = Format(shot_pos, "f")
         Else
             TextBox_distance.Text = ""
         End If

@@ -1318,8 +1318,6 @@ fase_default:
 
         ' aggiorna la posizione dello shot e la distanza tra i geofoni dal form Geometry (quando si entra in una acquisizione)
         shot_pos = Form_geometry.Label_distance.Text
-        ' The texts are converted implicitly, so a non-numeric entry throws here.
-        dist_tra_geofoni = Form_geometry.TextBox_spacing.Text
         Form_base.Button_Exit_Trigger.Visible = True
         ALT = False
         Form_base.Label_messaggi.Text = "Waiting for Trigger"

@@ -15,7 +15,13 @@ Public Class AcquisitionTests
                        Dim main = Forms.Form_base
                        Dim name = Path.Combine(DataFolder, "shot" & Date.Now.Ticks)
                        main.SaveFileDialog.FileName = name
-                       UI.OnForm(Of Form_geometry)(Sub(f) f.Button_SHOT.PerformClick())
+                       ' An emptied spacing box keeps the spacing; a distance typed and clicked is the shot's.
+                       UI.OnForm(Of Form_geometry)(Sub(f)
+                                                       f.TextBox_spacing.Text = ""
+                                                       f.TextBox_distance.Text = "6"
+                                                       Program.MouseClick(f.TextBox_distance)
+                                                       f.Button_SHOT.PerformClick()
+                                                   End Sub)
                        UI.OnForm(Of Data_ready)(Sub(f) f.Button_OK.PerformClick())
                        UI.Answer("Yes", "Save")
                        Program.Click(main.TRIGGER)
@@ -31,7 +37,7 @@ Public Class AcquisitionTests
                        Dim data = File.ReadAllLines(Path.Combine(DataFolder, "data_trigger.txt"))
                        Assert.Contains("Canale numero 4", data)
                        Dim saved = File.ReadAllLines(name & ".txt")
-                       Assert.Equal("240", saved(0).Trim())
+                       Assert.Equal({"240", "2", "6"}, {saved(0).Trim(), saved(2).Trim(), saved(3).Trim()})
                        Assert.False(File.Exists(name & ".sg2"))
                        ' The SEG-Y file reads back by its header: 500 us, 256 samples, IEEE floats, 4 traces.
                        Dim segy = File.ReadAllBytes(name & ".sgy")
