@@ -948,6 +948,8 @@ L2:
         If result = DialogResult.Yes Then
 
             Variables.Stacking = True
+            ' A new stack starts from empty traces: the rows of channels 1 to Geofoni are cleared.
+            Array.Clear(Table_trg, 0, Geofoni * Table_trg.GetLength(1))
 
             Label_Stacking.Visible = True
 

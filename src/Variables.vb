@@ -62,6 +62,8 @@ Public Module Variables 'DEFINIZIONE DI TUTTE LE VARIABILI GLOBALI pubbliche
 
     Public x_f(20000) As Single
 
+    Public Table_shot(96, 20000) As Single 'Ultimo colpo di ogni canale, come mostra_cond lo somma in stacking
+
     Public ALT As Boolean
 
     ''' <summary>

@@ -78,6 +78,7 @@ Module Varie
             Case 0 'inglese
                 Form_base.Label_messaggi.Text = "RECEPTION"
         End Select
+        Array.Clear(Table_shot, 0, Table_shot.Length)
         For canali = 1 To Geofoni
             If (unita(canali).Checked = True) Then
                 ' Example: with Maximum 100 and 4 geophones the bar shows 24, 49, 74 and 99, so it
@@ -125,6 +126,7 @@ Module Varie
                             ' With Stacking on, each shot is added to the sum already in Table_trg
                             ' instead of replacing it.
                             Table_trg(canali - 1, camp - 1) = Table_trg(canali - 1, camp - 1) + fase(canali - 1) * x_f(camp)
+                            Table_shot(canali - 1, camp - 1) = fase(canali - 1) * x_f(camp)
                         End If
                     Next camp
                     If (SN = True) Then calcola_SN(N_samples)
@@ -1525,15 +1527,15 @@ fase_default:
         Next canali
     End Sub
     ''' <summary>
-    ''' Subtracts x_f(1..N_samples) from every trace. x_f holds the samples of the last channel
-    ''' processed.
+    ''' Subtracts from every trace what the last shot added to it, as mostra_cond kept it in
+    ''' Table_shot.
     ''' </summary>
     Public Sub cancella()
-        'cancella dal grafico i dati di x_f
+        'cancella dal grafico i dati dell'ultimo colpo
         Dim camp, traccia As Integer
         For traccia = 1 To Geofoni
             For camp = 1 To N_samples
-                Table_trg(traccia - 1, camp - 1) = Table_trg(traccia - 1, camp - 1) - x_f(camp)
+                Table_trg(traccia - 1, camp - 1) = Table_trg(traccia - 1, camp - 1) - Table_shot(traccia - 1, camp - 1)
             Next camp
         Next traccia
     End Sub

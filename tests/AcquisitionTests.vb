@@ -58,34 +58,47 @@ Public Class AcquisitionTests
     Public Sub Stacking_adds_each_kept_shot_takes_a_rejected_one_back_and_writes_the_sum()
         UI.Run(Sub()
                    Using board As New Board()
-                       Program.Restart(Program.InitLines())
+                       Program.Restart(Program.InitLines(geofoni:=2))
                        Program.Connect(board.Port)
                        Dim main = Forms.Form_base
-                       UI.Answer("Yes")
-                       Program.Click(main.STACKING)
-                       Assert.True(Stacking)
+                       ' Two stacks, one after the other: each starts from empty traces, so each holds
+                       ' one shot's worth after its first shot.
+                       Dim oneShot As Double
+                       For round = 1 To 2
+                           UI.Answer("Yes")
+                           Program.Click(main.STACKING)
+                           Assert.True(Stacking)
 
-                       Dim kept(239) As Double
-                       UI.OnForm(Of Form_geometry)(Sub(f) f.Button_SHOT.PerformClick())
-                       UI.OnForm(Of Form_dialog)(Sub(f)
-                                                     For k = 0 To 239
-                                                         kept(k) = Table_trg(0, k)
-                                                     Next
-                                                     f.Button_ADD.PerformClick()
-                                                 End Sub)
-                       UI.Answer("Yes")
-                       UI.OnForm(Of Form_dialog)(Sub(f) f.Button_reject.PerformClick())
-                       UI.Answer("Yes")
-                       UI.OnForm(Of Form_base)(Sub(f) f.Button_Exit_Trigger.PerformClick(), Function(f) board.Received("52").Count = 3)
-                       UI.Answer("No", "Yes")
-                       Program.Click(main.TRIGGER)
-                       Assert.True(UI.WaitFor(Function() UI.Seen.Where(Function(s) s.Contains("Are You Sure ?")).Count() = 3, 40))
-                       Assert.False(Stacking)
-                       ' The second shot came back out: the sum written is the first shot.
-                       Dim written = Channel(File.ReadAllLines(Path.Combine(DataFolder, "data_trigger.txt")), 1)
-                       Assert.NotEqual(0, kept(100))
-                       For k = 0 To 239
-                           Assert.InRange(written(k), kept(k) - 1, kept(k) + 1)
+                           Dim kept(1, 239) As Double
+                           UI.OnForm(Of Form_geometry)(Sub(f) f.Button_SHOT.PerformClick())
+                           UI.OnForm(Of Form_dialog)(Sub(f)
+                                                         For k = 0 To 239
+                                                             kept(0, k) = Table_trg(0, k)
+                                                             kept(1, k) = Table_trg(1, k)
+                                                         Next
+                                                         f.Button_ADD.PerformClick()
+                                                     End Sub)
+                           UI.Answer("Yes")
+                           UI.OnForm(Of Form_dialog)(Sub(f) f.Button_reject.PerformClick())
+                           UI.Answer("Yes")
+                           Dim arms = 3 * round
+                           UI.OnForm(Of Form_base)(Sub(f) f.Button_Exit_Trigger.PerformClick(), Function(f) board.Received("52").Count = arms)
+                           UI.Answer("No", "Yes")
+                           Program.Click(main.TRIGGER)
+                           Assert.True(UI.WaitFor(Function() UI.Seen.Where(Function(s) s.Contains("Are You Sure ?")).Count() = arms, 40))
+                           Assert.False(Stacking)
+                           Dim size = Enumerable.Range(0, 240).Sum(Function(k) Math.Abs(kept(0, k)) + Math.Abs(kept(1, k)))
+                           If round = 1 Then oneShot = size
+                           Assert.InRange(size, 0.8 * oneShot, 1.25 * oneShot)
+                           ' The second shot came back out of each channel: the sum written is the first shot.
+                           Dim data = File.ReadAllLines(Path.Combine(DataFolder, "data_trigger.txt"))
+                           For c = 0 To 1
+                               Dim written = Channel(data, c + 1)
+                               Assert.NotEqual(0, kept(c, 100))
+                               For k = 0 To 239
+                                   Assert.InRange(written(k), kept(c, k) - 1, kept(c, k) + 1)
+                               Next
+                           Next
                        Next
                    End Using
                End Sub)
