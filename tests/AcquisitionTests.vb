@@ -117,6 +117,8 @@ Public Class AcquisitionTests
                        Assert.Equal("ACQUISITION", main.Label_messaggi.Text)
                        Assert.Equal(480, main.Chart1.Series(0).Points.Count)
                        Assert.StartsWith("cmd 50 unit 1 word 1284 type 0", board.Received("50")(0))
+                       ' The window keeps to the screen, as a maximised one does.
+                       Assert.InRange(main.Width, 1, Screen.PrimaryScreen.WorkingArea.Width)
                        Program.Click(main.ALT)
                        Dim cycles = board.Received("50").Count
                        Assert.True(UI.WaitFor(Function() board.Received("01").Count > 0 AndAlso Not main.Timer_running.Enabled, 8))

@@ -2,6 +2,11 @@ Namespace My
     Partial Friend Class MyApplication
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.Quasano.Form_base
+            ' Under Mono a maximised window keeps its designer size, which AutoSize then grows
+            ' without end: the window is the screen's working area, as on Windows, before Load
+            ' lays it out, and keeps that size.
+            Me.MainForm.AutoSize = False
+            Me.MainForm.Size = System.Windows.Forms.Screen.PrimaryScreen.WorkingArea.Size
             AddHandler System.Windows.Forms.Application.Idle, AddressOf EnableTopForm
         End Sub
 
