@@ -251,6 +251,8 @@ Public Class Form_base
     End Sub
 
     Private Sub Form_base_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        ' Under Mono a tip shown with an AutoPopDelay of 0 ends the program; it stays up 5 s.
+        ToolTip1.AutoPopDelay = 5000
         ' Under Mono the buttons made visible in Load stay behind the tool strip they lie on.
         Dim onStrip(Controls.Count - 1) As Control
         Controls.CopyTo(onStrip, 0)

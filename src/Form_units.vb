@@ -2,6 +2,8 @@ Public Class Form_units
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ToolTip1.SetToolTip(Label_freq, "Click to Change Radio Frequency")
+        ' Under Mono a tip shown with an AutoPopDelay of 0 ends the program; it stays up 5 s.
+        ToolTip1.AutoPopDelay = 5000
         ' Form_base's refresh timer stays off while this form polls the units. Only the OK handler
         ' switches it back on.
         Form_base.Timer_WD_Refresh.Enabled = False
