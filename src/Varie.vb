@@ -78,7 +78,7 @@ Module Varie
             Case 0 'inglese
                 Form_base.Label_messaggi.Text = "RECEPTION"
         End Select
-        Array.Clear(Table_shot, 0, Table_shot.Length)
+        Array.Clear(Table_shot, 0, Geofoni * Table_shot.GetLength(1))
         For canali = 1 To Geofoni
             If (unita(canali).Checked = True) Then
                 ' Example: with Maximum 100 and 4 geophones the bar shows 24, 49, 74 and 99, so it
