@@ -309,7 +309,7 @@ Partial Class Form_base
         Me.NumericUpDown_Geophones.Font = New System.Drawing.Font("Microsoft Sans Serif", 48.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NumericUpDown_Geophones.Location = New System.Drawing.Point(268, 82)
         Me.NumericUpDown_Geophones.Margin = New System.Windows.Forms.Padding(3, 5, 3, 5)
-        Me.NumericUpDown_Geophones.Maximum = New Decimal(New Integer() {96, 0, 0, 0})
+        Me.NumericUpDown_Geophones.Maximum = New Decimal(New Integer() {48, 0, 0, 0})
         Me.NumericUpDown_Geophones.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NumericUpDown_Geophones.Name = "NumericUpDown_Geophones"
         Me.NumericUpDown_Geophones.Size = New System.Drawing.Size(20, 98)

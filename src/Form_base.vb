@@ -54,7 +54,7 @@ Public Class Form_base
         If num = 0 Then
             uno = MsgBox("Go to International Options and change decimal separator from , to .", MsgBoxStyle.Exclamation)
         End If
-        max_num_geofoni = 96
+        max_num_geofoni = 48
         ' This maps the rate to the 1-to-7 spinner index. An unlisted rate selects index 3 (1000
         ' Hz) on the spinner only, and Fs keeps its value.
         Select Case Fs
@@ -1315,9 +1315,9 @@ L2:
 
 
     Private Sub TextBox_geofoni_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_geofoni.TextChanged
-        ' A value outside the spinner's 1 to 96 range raises an error when assigned to Value, and
+        ' A value outside the spinner's 1 to 48 range raises an error when assigned to Value, and
         ' the handler jumps to L0. Geofoni already holds the typed number at that point. Writing
-        ' max_num_geofoni into the box fires this handler again with 96.
+        ' max_num_geofoni into the box fires this handler again with 48.
         On Error GoTo L0
         If IsNumeric(TextBox_geofoni.Text) Then
 

@@ -146,9 +146,14 @@ Public Class ChartTests
 
                    main.TextBox_geofoni.Text = "abc"
                    Assert.Equal("", main.TextBox_geofoni.Text)
-                   main.TextBox_geofoni.Text = "120"
-                   Assert.Equal({"96", "96"}, {main.TextBox_geofoni.Text, CStr(Geofoni)})
-                   Assert.True(main.Controls.Contains(num_unit(96)))
+                   ' 60 is past the 48 units that Units and Ordinamento bind; Units then polls up to unit 48.
+                   main.TextBox_geofoni.Text = "60"
+                   Assert.Equal({"48", "48"}, {main.TextBox_geofoni.Text, CStr(Geofoni)})
+                   Using board As New Board("1-48")
+                       Program.Connect(board.Port)
+                       UI.OnForm(Of Form_units)(Sub(f) f.OK.PerformClick(), Function(f) board.Received("30").Any(Function(c) c.Contains("unit 48")))
+                       Program.Click(main.STATUS)
+                   End Using
                End Sub)
     End Sub
 

@@ -75,7 +75,7 @@ Public Class SerialTests
                        Dim texts As New Dictionary(Of Integer, String)
                        Dim bars As New Dictionary(Of Integer, Color)
                        Dim mom, trgShown As Integer
-                       ' The first poll ends with unit 26, which the board lacks.
+                       ' The first poll ends with unit 26, which the board lacks, then reads MOM; the second poll's MOM read shows the first is drawn.
                        UI.OnForm(Of Form_units)(Sub(f)
                                                     For Each k In {1, 7, 24, 25}
                                                         texts(k) = unita(k).Text.Trim()
@@ -84,7 +84,7 @@ Public Class SerialTests
                                                     mom = f.barra_MOM.Value
                                                     f.Check_TRG.Checked = True
                                                     trgShown = If(V_batt(3841).Visible, 1, 0)
-                                                End Sub, Function(f) unita(26).Text.Contains("No Signal"))
+                                                End Sub, Function(f) board.Received("20").Where(Function(c) c.Contains("unit 2561")).Count() >= 2)
                        UI.OnForm(Of Form_units)(Sub(f) f.OK.PerformClick(), Function(f) unita(3841).Text.StartsWith("TRG") AndAlso Not unita(3841).Text.Contains("No Signal") AndAlso board.Received("30").Any(Function(c) c.Contains("unit 3841")))
                        Program.Click(Forms.Form_base.STATUS)
                        Assert.Equal("1", texts(1))
