@@ -45,6 +45,9 @@ Public Class Form_units
         Timer_status.Enabled = True
         ' The "/" operator yields a Double, so a value of 2450 is shown as "2.45 GHz".
         Label_freq.Text = frequenza_RX / 1000 & " GHz"
+        ' Under Mono the form's font scaling leaves the box smaller than its 14 pt text, which is then not drawn.
+        Dim testo As Size = TextRenderer.MeasureText(Label_freq.Text, Label_freq.Font)
+        Label_freq.ClientSize = New Size(Math.Max(Label_freq.ClientSize.Width, testo.Width), Math.Max(Label_freq.ClientSize.Height, testo.Height))
 
     End Sub
 

@@ -38,10 +38,7 @@ Public Class ChartTests
 
     ''' <summary>A digest of the control's pixels as the screen shows them once pending messages are handled.</summary>
     Private Shared Function OnScreen(ByVal target As Control) As String
-        UI.Pump()
-        Dim area = Rectangle.Intersect(target.RectangleToScreen(target.ClientRectangle), Screen.PrimaryScreen.Bounds)
-        Using shot As New Bitmap(area.Width, area.Height), g = Graphics.FromImage(shot), png As New MemoryStream
-            g.CopyFromScreen(area.Location, Point.Empty, area.Size)
+        Using shot = UI.OnScreen(target), png As New MemoryStream
             shot.Save(png, Imaging.ImageFormat.Png)
             Return Convert.ToBase64String(Security.Cryptography.MD5.Create().ComputeHash(png.ToArray()))
         End Using

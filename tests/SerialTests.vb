@@ -108,8 +108,13 @@ Public Class SerialTests
                        Program.Connect(board.Port)
                        Dim first As String = ""
                        Dim shown As String = ""
+                       Dim drawn As Boolean
                        UI.OnForm(Of Form_units)(Sub(f)
                                                     first = f.Label_freq.Text
+                                                    ' The label's dark text on its light blue box, as the screen shows it.
+                                                    Using shot = UI.OnScreen(f.Label_freq)
+                                                        drawn = Enumerable.Range(0, shot.Width * shot.Height).Any(Function(i) shot.GetPixel(i Mod shot.Width, i \ shot.Width).GetBrightness() < 0.3)
+                                                    End Using
                                                     Program.Click(f.Label_freq)
                                                 End Sub)
                        UI.OnForm(Of Form_frequenze_RX)(Sub(f)
@@ -123,6 +128,7 @@ Public Class SerialTests
                                                 End Sub, Function(f) Not Windows.Forms.Application.OpenForms.OfType(Of Form_frequenze_RX).Any(Function(x) x.Visible))
                        Program.Click(Forms.Form_base.STATUS)
                        Assert.Equal({"2.4 GHz", "2.45 GHz"}, {first, shown})
+                       Assert.True(drawn, "frequency drawn")
                        Assert.Contains(UI.Seen, Function(s) s.Contains("Radio Frequency Set"))
                        Assert.Contains(board.Received("E0"), Function(c) c.StartsWith("cmd E0 unit 0 word 50 "))
                    End Using

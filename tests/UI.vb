@@ -85,6 +85,17 @@ Public Module UI
         Application.RaiseIdle(EventArgs.Empty)
     End Sub
 
+    ''' <summary>The control's client area as the screen shows it once pending messages are handled.</summary>
+    Public Function OnScreen(ByVal target As Control) As Bitmap
+        Pump()
+        Dim area = Rectangle.Intersect(target.RectangleToScreen(target.ClientRectangle), Screen.PrimaryScreen.Bounds)
+        Dim shot As New Bitmap(area.Width, area.Height)
+        Using g = Graphics.FromImage(shot)
+            g.CopyFromScreen(area.Location, Point.Empty, area.Size)
+        End Using
+        Return shot
+    End Function
+
     ''' <summary>
     ''' Posts the next step's action once its form shows, so that it runs outside this tick: a
     ''' modal box it opens must not hold the timer.
