@@ -116,7 +116,7 @@ Public Class SerialTests
                                                         drawn = Enumerable.Range(0, shot.Width * shot.Height).Any(Function(i) shot.GetPixel(i Mod shot.Width, i \ shot.Width).GetBrightness() < 0.3)
                                                     End Using
                                                     Program.Click(f.Label_freq)
-                                                End Sub)
+                                                End Sub, Function(f) f.Timer_status.Enabled) ' Load pumps messages, then starts the poll and writes the frequency.
                        UI.OnForm(Of Form_frequenze_RX)(Sub(f)
                                                            f.RadioButton_2450.Checked = True
                                                            f.Button1.PerformClick()
