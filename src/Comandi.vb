@@ -207,7 +207,7 @@ Module Comandi
                 ' 66051.
                 dati(j) = z + k * 256 + kk * 65536
                 If dati(j) > 8388607 Then
-                    dati(j) = -16777216 + dati(j) - 1
+                    dati(j) = -16777216 + dati(j)
                 End If
                 media = media + dati(j)
                 j = j + 1

@@ -59,6 +59,8 @@ Public Class Form_CODE
     Private Sub RadioButton_Unit_MouseClick(sender As Object, e As MouseEventArgs) Handles RadioButton_Unit.MouseClick
         Me.BackColor = Color.LightBlue
         text_read.Text = codice
+        Button_read.Visible = True
+        text_read.Visible = True
         RadioButton_Unit.Checked = True
         TextBox_program.BackColor = Color.LightBlue
         Button_write.Visible = True
@@ -111,11 +113,10 @@ Public Class Form_CODE
         Dim risposta As MsgBoxResult
         risposta = MsgBox("Are You Sure ?", MsgBoxStyle.YesNo)
         If (risposta = MsgBoxResult.Yes) Then
-            If IsNumeric(Text_write.Text) Then
+            ' A unit number is a whole number below 2560, from which codes mean MOM or trigger;
+            ' any other entry writes nothing.
+            If IsNumeric(Text_write.Text) AndAlso Text_write.Text >= 0 AndAlso Text_write.Text < 2560 AndAlso Text_write.Text = Int(Text_write.Text) Then
                 Dim Value As Integer
-                ' The implicit conversion rounds a fractional entry and throws for a value outside
-                ' Integer range. A number of 2560 or more reads back as MOM or trigger on the next
-                ' load.
                 Value = Text_write.Text
                 codice = Value
                 write_Unit(codice)

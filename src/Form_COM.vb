@@ -41,14 +41,14 @@ Public Class Form_COM
         Try
 
             Form_base.SerialPort1.Open()
-        Catch ex As System.IO.IOException
+        Catch ex As Exception When TypeOf ex Is System.IO.IOException OrElse TypeOf ex Is UnauthorizedAccessException
 
             MsgBox("Port Number not correct")
 
         End Try
 
-        ' Only IOException is caught, so a failed Open leaves the port closed and skips this
-        ' block, keeping the list enabled for another pick.
+        ' A port that is missing or refuses access stays closed and skips this block, keeping the
+        ' list enabled for another pick.
         If Form_base.SerialPort1.IsOpen = True Then
 
             ' The port is now open, and a second pick would change PortName on an open port, so

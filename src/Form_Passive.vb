@@ -36,12 +36,13 @@ Public Class Form_Passive
 
                     risposta = MsgBox("Are You Sure ?", MsgBoxStyle.YesNo, "")
 
-                    If risposta = MsgBoxResult.Yes Then
-
+                    If risposta = MsgBoxResult.No Then
+                        GoTo fine_acquisizione
                     End If
 
                 Case MsgBoxResult.No
                     MsgBox("Pls change file name")
+                    My.Forms.Form_Passive.Show()
                     GoTo fine_acquisizione
             End Select
 
@@ -183,9 +184,8 @@ fine_acquisizione:
     Private Sub TextBox_N_acq_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_N_acq.TextChanged
         Dim durata_processo As Single
 
-        ' Non-numeric text keeps the previous count; a number too large for Integer makes CInt
-        ' throw.
-        If Not IsNumeric(TextBox_N_acq.Text) Then Exit Sub
+        ' Non-numeric text, or a number beyond Integer's range, keeps the previous count.
+        If Not IsNumeric(TextBox_N_acq.Text) OrElse Math.Abs(CDbl(TextBox_N_acq.Text)) > Integer.MaxValue Then Exit Sub
 
         N_acquisizioni = CInt(TextBox_N_acq.Text)
 

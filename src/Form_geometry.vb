@@ -46,6 +46,7 @@ Public Class Form_geometry
         End If
 
         mybrush.Dispose()
+        newPen.Dispose()
         g.Dispose()
 
     End Sub
@@ -94,7 +95,7 @@ Public Class Form_geometry
             ' and shot_pos 5 put the marker 110 px right of the first unit.
             Label_Shot.Left = start_point + shot_pos * intervallo / dist_tra_geofoni
             Picture_Shot.Top = Label_Shot.Top - Picture_Shot.Height
-            Picture_Shot.Left = Label_Shot.Left - Picture_Shot.Width / 2 + Label_Shot.Width
+            Picture_Shot.Left = Label_Shot.Left - Picture_Shot.Width / 2
 
         Else
 
@@ -112,9 +113,9 @@ Public Class Form_geometry
             ' With one unit there is no step between units, so a fixed 200 is used as the scale.
             intervallo = 200
             Label_Shot.Top = 300 - Label_Shot.Height
-            Label_Shot.Left = Me.Size.Width / 2 + shot_pos * intervallo
+            Label_Shot.Left = Me.Size.Width / 2 + shot_pos * intervallo / dist_tra_geofoni
             Picture_Shot.Top = Label_Shot.Top - Picture_Shot.Height
-            Picture_Shot.Left = Label_Shot.Left - Picture_Shot.Width / 2 + Label_Shot.Width
+            Picture_Shot.Left = Label_Shot.Left - Picture_Shot.Width / 2
 
         End If
 
@@ -148,7 +149,7 @@ Public Class Form_geometry
             Label_Shot.Left = 0
         End If
 
-        If (Picture_Shot.Left > Me.Width) Then
+        If (Picture_Shot.Left > Me.Width - Picture_Shot.Width) Then
             Picture_Shot.Left = Me.Width - Picture_Shot.Width
             Label_Shot.Left = Picture_Shot.Left
         End If
@@ -173,7 +174,7 @@ Public Class Form_geometry
             Label_Shot.Left = 0
         End If
 
-        If (Picture_Shot.Left > Me.Width) Then
+        If (Picture_Shot.Left > Me.Width - Picture_Shot.Width) Then
             Picture_Shot.Left = Me.Width - Picture_Shot.Width
             Label_Shot.Left = Picture_Shot.Left
         End If
@@ -190,6 +191,7 @@ Public Class Form_geometry
         Dim jj As Integer
         For jj = 1 To Geofoni
             Me.Controls.Remove(numero(jj))
+            numero(jj).Dispose()
         Next jj
         save_init()
         Me.Close()
@@ -215,7 +217,7 @@ Public Class Form_geometry
             Label_Shot.Left = 0
         End If
 
-        If (Picture_Shot.Left > Me.Width) Then
+        If (Picture_Shot.Left > Me.Width - Picture_Shot.Width) Then
             Picture_Shot.Left = Me.Width - Picture_Shot.Width
             Label_Shot.Left = Picture_Shot.Left
         End If
@@ -239,7 +241,7 @@ Public Class Form_geometry
             Label_Shot.Left = 0
         End If
 
-        If (Picture_Shot.Left > Me.Width) Then
+        If (Picture_Shot.Left > Me.Width - Picture_Shot.Width) Then
             Picture_Shot.Left = Me.Width - Picture_Shot.Width
             Label_Shot.Left = Picture_Shot.Left
         End If
@@ -260,6 +262,7 @@ Public Class Form_geometry
         ' the first unit.
         shot_pos = 0
         Label_distance.Text = shot_pos
+        TextBox_distance.Text = Label_distance.Text
         Label_Shot.Left = start_point + shot_pos * intervallo
         Picture_Shot.Left = Label_Shot.Left - Picture_Shot.Width / 2
 
@@ -273,6 +276,7 @@ Public Class Form_geometry
         End If
         shot_pos = 0
         Label_distance.Text = shot_pos
+        TextBox_distance.Text = Label_distance.Text
         Label_Shot.Left = start_point + shot_pos * intervallo
         Picture_Shot.Left = Label_Shot.Left - Picture_Shot.Width / 2
 
@@ -287,6 +291,8 @@ Public Class Form_geometry
 
         Dim diff As Single
 
+        ' A spacing of 0 or less would divide the shot position by zero: the spacing is kept.
+        If (TextBox_spacing.Text <= 0) Then Exit Sub
         dist_tra_geofoni = TextBox_spacing.Text
         diff = (dist_tra_geofoni) * 10
         diff = Int(diff)
@@ -335,6 +341,7 @@ Errore:
         Dim j As Integer
         For j = 1 To Geofoni
             Me.Controls.Remove(numero(j))
+            numero(j).Dispose()
         Next j
 
         ' Cleared before prepara_trigger so the shot starts without the earlier loaded data.
@@ -377,7 +384,7 @@ Errore:
             Label_Shot.Left = 0
         End If
 
-        If (Picture_Shot.Left > Me.Width) Then
+        If (Picture_Shot.Left > Me.Width - Picture_Shot.Width) Then
             Picture_Shot.Left = Me.Width - Picture_Shot.Width
             Label_Shot.Left = Picture_Shot.Left
         End If

@@ -4,8 +4,8 @@ Public Class Form_units
         ToolTip1.SetToolTip(Label_freq, "Click to Change Radio Frequency")
         ' Under Mono a tip shown with an AutoPopDelay of 0 ends the program; it stays up 5 s.
         ToolTip1.AutoPopDelay = 5000
-        ' Form_base's refresh timer stays off while this form polls the units. Only the OK handler
-        ' switches it back on.
+        ' Form_base's refresh timer stays off while this form polls the units. OK, or closing the
+        ' window, switches it back on.
         Form_base.Timer_WD_Refresh.Enabled = False
         ' ALT False lets each tick re-arm Timer_status.
         ALT = False
@@ -63,6 +63,13 @@ Public Class Form_units
 
         Close()
 
+    End Sub
+
+    Private Sub Form_units_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        ' The window's close button ends the polling as OK does.
+        Form_base.Timer_WD_Refresh.Enabled = True
+        Timer_status.Enabled = False
+        ALT = True
     End Sub
 
     ''' <summary>
@@ -429,6 +436,9 @@ Public Class Form_units
         Dim pen As New Pen(Color.Blue, 1)
         formGraphics.DrawRectangle(pen, r1)
         formGraphics.FillRectangle(redBrush, r1)
+        blueBrush.Dispose()
+        redBrush.Dispose()
+        pen.Dispose()
 
     End Sub
 
@@ -477,8 +487,8 @@ Public Class Form_units
             barra_MOM.Value = 415 * (vbatt - 300) / 115
         End If
 
-        ' The OK button sets ALT to True, so a tick already running when the form closes does not
-        ' start polling again.
+        ' OK and closing the window set ALT to True, so a tick already running when the form closes
+        ' does not start polling again.
         If ALT = False Then Timer_status.Enabled = True
 
     End Sub

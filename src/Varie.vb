@@ -10,21 +10,22 @@ Imports System.Math
 ''' </summary>
 Module Varie
     ''' <summary>
-    ''' Shows 20·log10(K/σ) dB, where σ is the population standard deviation of x_f(0) to
-    ''' x_f(N_samples − 1) and K is the fixed constant below. A σ of K/1000 shows "60.0dB".
+    ''' Shows 20·log10(K/σ) dB, where σ is the population standard deviation of x_f(1) to
+    ''' x_f(N_samples), the filtered trace as mostra_cond stores it, and K is the fixed constant
+    ''' below. A σ of K/1000 shows "60.0dB".
     ''' </summary>
     Public Sub calcola_SN(ByVal N_samples As Object)
         Dim N_samples_SN As Integer
         Dim x_medio As Single = 0
         Dim N_camp As Object
         Dim camp
-        For camp = 0 To N_samples - 1
+        For camp = 1 To N_samples
             x_medio = x_medio + x_f(camp)
         Next
         x_medio = x_medio / N_samples
         Dim dev As Single = 0
 
-        For camp = 0 To N_samples - 1
+        For camp = 1 To N_samples
             dev = dev + (x_f(camp) - x_medio) ^ 2
         Next
         Dim dev_std As Single = System.Math.Sqrt(dev / N_samples)
@@ -360,6 +361,8 @@ init_default:
 
 leggi_fase:
         'Leggi file fase
+        ' An error in init.txt left its handler active; it ends here, so fase_default takes the next one.
+        On Error GoTo -1
         On Error GoTo fase_default
         Dim fase_path As String
         fase_path = CStr(myDirectory + "\fase.txt")
@@ -538,7 +541,7 @@ fase_default:
         Dim max As Single = 0
         Dim min As Single = 0
         Dim camp As Integer
-        For camp = 1 To N_samples - 1
+        For camp = 0 To N_samples - 1
             If (Table_trg(traccia, camp) > max) Then
                 max = Table_trg(traccia, camp)
             End If
@@ -780,7 +783,8 @@ fase_default:
         Form_base.SaveFileDialog.Title = "Save a sg2 and sgy File"
         Form_base.SaveFileDialog.RestoreDirectory = True
         Form_base.SaveFileDialog.InitialDirectory = Application.StartupPath + "\data"
-        Form_base.SaveFileDialog.ShowDialog()
+        ' Cancel writes nothing, even where FileName keeps the name of an earlier save.
+        If Form_base.SaveFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
         file_source_name = Form_base.SaveFileDialog.FileName
         If (Form_base.SaveFileDialog.FileName <> "") Then
             ' Both converters read data\data_trigger.txt, so it must be closed before this runs.
@@ -1247,6 +1251,7 @@ fase_default:
         geofoni_prec = 96 ' massimo valore possibile
         For camp As Integer = 1 To geofoni_prec + 1
             Form_base.Controls.Remove(num_unit(camp))
+            If num_unit(camp) IsNot Nothing Then num_unit(camp).Dispose()
         Next camp
         For camp As Integer = 1 To Geofoni
             num_unit(camp) = New Label()

@@ -30,7 +30,7 @@ Public Class form_geometria_2
     Private Sub DataGridview_layout_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridview_layout.CellClick
 
         Dim punto As Single
-        punto = Me.DataGridview_layout.CurrentCell.Value
+        If IsNumeric(Me.DataGridview_layout.CurrentCell.Value) Then punto = Me.DataGridview_layout.CurrentCell.Value
 
     End Sub
 

@@ -44,6 +44,15 @@ Public Class AcquisitionTests
                        Dim word = Function(at As Integer) segy(at) * 256 + segy(at + 1)
                        Assert.Equal({500, 256, 5}, {word(3216), word(3220), word(3224)})
                        Assert.Equal(3600 + 4 * (240 + 256 * 4), segy.Length)
+
+                       ' The next shot's save cancelled: the dialog keeps the name, the files stay.
+                       Dim savedAt = File.GetLastWriteTimeUtc(name & ".txt")
+                       UI.OnForm(Of Form_geometry)(Sub(f) f.Button_SHOT.PerformClick())
+                       UI.OnForm(Of Data_ready)(Sub(f) f.Button_OK.PerformClick())
+                       UI.Answer("Yes", "Cancel")
+                       Program.Click(main.TRIGGER)
+                       Assert.True(UI.WaitFor(Function() UI.Seen.Where(Function(s) s.Contains("Save a sg2")).Count() = 2, 30), String.Join(";", UI.Seen))
+                       Assert.False(UI.WaitFor(Function() File.GetLastWriteTimeUtc(name & ".txt") <> savedAt, 5), "rewritten")
                    End Using
                End Sub)
     End Sub
@@ -160,6 +169,14 @@ Public Class AcquisitionTests
                            Assert.True(File.Exists(Path.Combine(DataFolder, name & k & ".sgy")))
                            Assert.False(File.Exists(Path.Combine(DataFolder, name & k & ".sg2")))
                        Next
+
+                       ' An earlier first file: overwrite, then not sure, records nothing.
+                       File.WriteAllText(Path.Combine(DataFolder, name & "1.sg2"), "")
+                       Program.Click(Forms.Form_base.ENUMERATION)
+                       Forms.Form_Passive.TextBox_N_volte_passivo.Text = name
+                       UI.Answer("Yes", "No")
+                       Forms.Form_Passive.Button2.PerformClick()
+                       Assert.Equal(2, board.Received("50").Count)
                    End Using
                End Sub)
     End Sub
@@ -171,6 +188,9 @@ Public Class AcquisitionTests
                    UI.OnForm(Of Form_geometry)(Sub(f)
                                                    f.Button2.PerformClick()
                                                    f.Button_ds.PerformClick()
+                                                   ' A spacing of 0 keeps 2.1, and the shot still moves.
+                                                   f.TextBox_spacing.Text = "0"
+                                                   f.Button_ds.PerformClick()
                                                    f.Button3.PerformClick()
                                                End Sub)
                    UI.OnForm(Of Form_Ordinamento)(Sub(f)
@@ -180,7 +200,7 @@ Public Class AcquisitionTests
                    UI.OnForm(Of Form_geometry)(Sub(f) f.Button_EXIT.PerformClick(), Function(f) f.Enabled)
                    Program.Click(Forms.Form_base.PictureBox_geometry)
                    Dim init = File.ReadAllText(Path.Combine(Program.Folder, "init.txt")).Split(vbCr)
-                   Assert.Equal({"2.1", "0.05"}, {init(4), init(5)})
+                   Assert.Equal({"2.1", "0.1"}, {init(4), init(5)})
                    Assert.Equal("30", init(22 + 3))
                End Sub)
     End Sub

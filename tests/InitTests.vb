@@ -80,6 +80,9 @@ Public Class InitTests
                        Program.MouseClick(code.RadioButton_TRG)
                        UI.Answer("Yes")
                        Program.MouseClick(code.Button_write2)
+                       ' Back on UNIT, the code can be read again.
+                       Program.MouseClick(code.RadioButton_Unit)
+                       Assert.True(code.Button_read.Visible AndAlso code.text_read.Visible, "read button and box")
                        Forms.Form_CODE = Nothing
                        Forms.Form_CODE.Show()
                        Assert.Equal("This Unit is a Trigger Unit", Forms.Form_CODE.TextBox_program.Text)

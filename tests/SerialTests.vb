@@ -24,24 +24,30 @@ Public Class SerialTests
     Public Sub Connect_to_a_port_that_is_no_device_says_so_and_keeps_the_list_open()
         UI.Run(Sub()
                    Const dead = "/dev/ttyUSB6"
+                   Const denied = "/dev/ttyUSB5"
                    File.Delete(dead)
-                   Dim link = Process.Start("ln", "-s /nonexistent/pty " & dead)
-                   link.WaitForExit()
+                   File.Delete(denied)
+                   Process.Start("ln", "-s /nonexistent/pty " & dead).WaitForExit()
+                   ' A port that refuses access: the kernel's read-only file takes no writer, not even root.
+                   Process.Start("ln", "-s /sys/devices/system/cpu/online " & denied).WaitForExit()
                    Try
                        Program.Restart(Program.InitLines())
                        Dim listStillOpen As Boolean
                        UI.OnForm(Of Form_COM)(Sub(f) f.ListBox1.SelectedItem = dead)
+                       UI.Answer("OK")
+                       UI.OnForm(Of Form_COM)(Sub(f) f.ListBox1.SelectedItem = denied)
                        UI.Answer("OK")
                        UI.OnForm(Of Form_COM)(Sub(f)
                                                   listStillOpen = f.ListBox1.Enabled
                                                   f.Close()
                                               End Sub)
                        Forms.Form_base.RS485_ToolStrip.PerformClick()
-                       Assert.Contains(UI.Seen, Function(s) s.Contains("Port Number not correct"))
+                       Assert.Equal(2, UI.Seen.Where(Function(s) s.Contains("Port Number not correct")).Count())
                        Assert.True(listStillOpen)
                        Assert.False(Forms.Form_base.SerialPort1.IsOpen)
                    Finally
                        File.Delete(dead)
+                       File.Delete(denied)
                    End Try
                End Sub)
     End Sub
@@ -122,11 +128,13 @@ Public Class SerialTests
                                                            f.Button1.PerformClick()
                                                        End Sub)
                        UI.Answer("OK")
+                       ' Closed by the window's close button, as OK closes it.
                        UI.OnForm(Of Form_units)(Sub(f)
                                                     shown = f.Label_freq.Text
-                                                    f.OK.PerformClick()
+                                                    f.Close()
                                                 End Sub, Function(f) Not Windows.Forms.Application.OpenForms.OfType(Of Form_frequenze_RX).Any(Function(x) x.Visible))
                        Program.Click(Forms.Form_base.STATUS)
+                       Assert.True(Forms.Form_base.Timer_WD_Refresh.Enabled AndAlso Not Forms.Form_units.Timer_status.Enabled, "watchdog back, polling over")
                        Assert.Equal({"2.4 GHz", "2.45 GHz"}, {first, shown})
                        Assert.True(drawn, "frequency drawn")
                        Assert.Contains(UI.Seen, Function(s) s.Contains("Radio Frequency Set"))

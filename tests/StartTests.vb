@@ -17,6 +17,13 @@ Public Class StartTests
                    Assert.Equal("2000", Forms.Form_base.Label_Fs.Text)
                    Assert.Equal("256", Forms.Form_base.Label_Samples.Text)
                    Assert.Equal("1", Forms.Form_base.TextBox_geofoni.Text)
+
+                   ' A damaged init.txt, then a fase.txt shorter than its 256 lines: defaults for both.
+                   File.WriteAllText(Path.Combine(Program.Folder, "fase.txt"), "1" & vbCr & "-1" & vbCr)
+                   Program.Restart({"abc"})
+                   File.Delete(Path.Combine(Program.Folder, "fase.txt"))
+                   Assert.Equal("2000", Forms.Form_base.Label_Fs.Text)
+                   Assert.Equal(1, fase(1))
                End Sub)
     End Sub
 End Class
