@@ -320,11 +320,11 @@ Module Comandi
         Variables.N_bytes_da_ricevere = Num_bytes
 
         Variables.time_expired = False
-        Dim flag As Boolean
+        Dim con_timeout As Boolean
         If attesa = 0 Then
-            flag = False
+            con_timeout = False
         Else
-            flag = True
+            con_timeout = True
             Form_base.Timer_attesa.Enabled = True
             Form_base.Timer_attesa.Interval = attesa
         End If
@@ -338,7 +338,7 @@ Module Comandi
                 Exit Do
             End If
 
-            If flag Then
+            If con_timeout Then
                 If Variables.time_expired Then
                     Variables.time_expired = False
                     Read_Nbytes = -1

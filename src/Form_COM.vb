@@ -2,7 +2,7 @@ Imports System.IO.Ports
 
 Public Class Form_COM
 
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form_COM_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim Buff(16) As String
 

@@ -51,7 +51,7 @@ Public Class Form_Init
         tipo_grafico = ComboBox_style.SelectedIndex
         SN = CheckBox_SN.Checked
 
-        ' Background and grid go on the chart as Form1_Load puts them.
+        ' Background and grid go on the chart as Form_base_Load puts them.
         Form_base.Chart1.ChartAreas(0).BackColor = If(Background_color = 0, Color.White, Color.Black)
         Form_base.Chart1.ChartAreas(0).AxisX.MajorGrid.Enabled = Grid
         Form_base.Chart1.ChartAreas(0).AxisY.MajorGrid.Enabled = Grid

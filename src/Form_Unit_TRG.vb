@@ -47,7 +47,7 @@ Partial Public Class Form_Unit_TRG
     Friend WithEvents Check66 As System.Windows.Forms.CheckBox
     Friend WithEvents Check65 As System.Windows.Forms.CheckBox
 
-    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Form_Unit_TRG_Load(sender As System.Object, e As System.EventArgs)
         ' Pause the main screen's refresh while this dialog is open; Button1 turns it back on.
         Form_base.Timer_WD_Refresh.Enabled = False
         ' ALT stays False while the dialog is shown and becomes True again when it closes.

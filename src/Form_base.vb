@@ -26,7 +26,7 @@ Public Class Form_base
         Time_expired = True
 
     End Sub
-    Public Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Public Sub Form_base_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim num As Single
         Dim uno As MsgBoxResult
         Dim sDir As String

@@ -14,7 +14,7 @@ Public Class Form_geometry
     Dim intervallo As Integer
 
 
-    Private Sub Form_geometry2_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+    Private Sub Form_geometry_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
 
         Dim newPen As New Pen(Color.Black)
         Dim g As Graphics = Me.CreateGraphics()
@@ -51,7 +51,7 @@ Public Class Form_geometry
 
     End Sub
 
-    Private Sub Form_geometry2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form_geometry_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         Me.Left = Form_base.Left

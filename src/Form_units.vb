@@ -1,6 +1,6 @@
 Public Class Form_units
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub Form_units_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ToolTip1.SetToolTip(Label_freq, "Click to Change Radio Frequency")
         ' Under Mono a tip shown with an AutoPopDelay of 0 ends the program; it stays up 5 s.
         ToolTip1.AutoPopDelay = 5000
@@ -427,7 +427,7 @@ Public Class Form_units
     ''' Draws a fixed 10 x 50 rectangle at (100, 100) on every Paint. The red fill is drawn after
     ''' the blue outline and covers all of it except the right and bottom edges.
     ''' </summary>
-    Private Sub Form_Unit_TRG_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
+    Private Sub Form_units_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
 
         Dim blueBrush As New SolidBrush(Color.Blue)
         Dim redBrush As New SolidBrush(Color.Red)
