@@ -132,11 +132,10 @@ Module Comandi
     Public Function ricN(ByVal codice As Integer, ByVal n As Int64, ByVal fine As Boolean, ByVal timeout As Boolean) As Integer
         ' Acquisizione
         Dim data(63), dato(10000), pre(1000) As Byte
-        Dim i, k, kk, z, temp As Integer
+        Dim k, kk, z As Integer
         Dim j As Int64
         Dim media As Single
         Dim j1, i1 As Int64
-        Dim max As Single
         Dim n_bytes_da_ricevere As Int64
         Dim timeout_rx As Single
 

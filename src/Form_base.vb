@@ -28,7 +28,6 @@ Public Class Form_base
     End Sub
     Public Sub Form_base_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim num As Single
-        Dim uno As MsgBoxResult
         Dim sDir As String
         Dim kk As Integer
 
@@ -52,7 +51,7 @@ Public Class Form_base
         num = 0.5
         num = Val(num)
         If num = 0 Then
-            uno = MsgBox("Go to International Options and change decimal separator from , to .", MsgBoxStyle.Exclamation)
+            MsgBox("Go to International Options and change decimal separator from , to .", MsgBoxStyle.Exclamation)
         End If
         max_num_geofoni = 48
         ' This maps the rate to the 1-to-7 spinner index. An unlisted rate selects index 3 (1000
@@ -279,7 +278,6 @@ Public Class Form_base
 
         Dim Filename As String
         Dim CR As Integer
-        Dim scorri As Integer
         Dim sorg_trace As IO.FileInfo
         Dim nome_traccia As String
         Dim righe As String()
@@ -1037,18 +1035,17 @@ L2:
     ''' </summary>
     Private Sub Chart1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Chart1.MouseClick
         If cursor_setting Then
-            Dim dialogresult As MsgBoxResult
             Select Case reg_curs
                 Case 0
                     graph_y_offset = e.Y
                     reg_curs = 1
-                    dialogresult = MsgBox("Now Click with Mouse on BOTTOM of Graph", MsgBoxStyle.OkOnly)
+                    MsgBox("Now Click with Mouse on BOTTOM of Graph", MsgBoxStyle.OkOnly)
                 Case 1
                     altezza_grafico = e.Y
                     altezza_grafico = altezza_grafico - graph_y_offset
                     reg_curs = 2
                     cursor_setting = False
-                    dialogresult = MsgBox("Now verify if cursor is correct; if yes, exit to save", MsgBoxStyle.OkOnly)
+                    MsgBox("Now verify if cursor is correct; if yes, exit to save", MsgBoxStyle.OkOnly)
 
             End Select
         End If
@@ -1057,7 +1054,6 @@ L2:
 
     Private Sub Chart1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Chart1.MouseMove
         Dim cursore As Single
-        Dim tempo As Single
 
         Dim dist As Single
         Dim s As Single
@@ -1087,14 +1083,11 @@ L2:
     ''' </summary>
     Private Sub Chart1_PostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataVisualization.Charting.ChartPaintEventArgs) Handles Chart1.PostPaint
 
-        Dim az_sample, tttt As Single
-        Dim i, e_esimo, NN, PPP As Integer
+        Dim e_esimo As Integer
 
         Dim p1 As New List(Of PointF)
         Dim v_shift, v_shift_shot As Single
-        Dim x_devia_positivo As Single
-        Dim u, posiz_x, ID_local As Single
-        Dim dd As Single
+        Dim posiz_x As Single
 
 
         ' GetPositionFromAxis returns chart-relative percent coordinates, and GetAbsolutePoint

@@ -82,9 +82,7 @@ Public Class Form_frequenze_RX
 
         Form_base.SerialPort1.Write(Command_frequency, 0, 32)
 
-        Dim result As MsgBoxResult
-
-        result = MsgBox("Radio Frequency Set")
+        MsgBox("Radio Frequency Set")
 
 
         Form_units.Label_freq.Text = FREQUENZA_RX / 1000 & " GHz"

@@ -15,9 +15,7 @@ Module Varie
     ''' below. A σ of K/1000 shows "60.0dB".
     ''' </summary>
     Public Sub calcola_SN(ByVal N_samples As Object)
-        Dim N_samples_SN As Integer
         Dim x_medio As Single = 0
-        Dim N_camp As Object
         Dim camp
         For camp = 1 To N_samples
             x_medio = x_medio + x_f(camp)
@@ -312,10 +310,10 @@ Module Varie
         Dim myAssemblyInfo As Microsoft.VisualBasic.ApplicationServices.AssemblyInfo = My.Application.Info
         Dim myDirectory As String = myAssemblyInfo.DirectoryPath
         Dim init_path As String
-        init_path = CStr(myDirectory + "\init.txt")
+        init_path = myDirectory + "\init.txt"
         If (System.IO.File.Exists(init_path) = True) Then
             ' ReadAllLines also splits on a bare CR, which is the separator save_init writes.
-            linee = System.IO.File.ReadAllLines(CStr(init_path))
+            linee = System.IO.File.ReadAllLines(init_path)
             N_samples = CLng(linee(0))
             ' Zero means unset and is replaced by the default.
             If (N_samples = 0) Then N_samples = 256
@@ -324,7 +322,7 @@ Module Varie
             Geofoni = CInt(linee(2))
             If (Geofoni = 0) Then Geofoni = 1
             Num_sch_master = linee(3)
-            If (CDbl(Num_sch_master) < 0) Then Num_sch_master = CStr(1)
+            If (CDbl(Num_sch_master) < 0) Then Num_sch_master = "1"
             dist_tra_geofoni = CSng(linee(4))
             If (dist_tra_geofoni <= 0) Then dist_tra_geofoni = 1
             shot_pos = CSng(linee(5))
@@ -365,7 +363,7 @@ leggi_fase:
         On Error GoTo -1
         On Error GoTo fase_default
         Dim fase_path As String
-        fase_path = CStr(myDirectory + "\fase.txt")
+        fase_path = myDirectory + "\fase.txt"
         If (System.IO.File.Exists(fase_path) = True) Then
             Dim linee_fase() As String
             linee_fase = System.IO.File.ReadAllLines(CStr(fase_path))
@@ -1218,7 +1216,7 @@ fase_default:
         N_samples = 256
         Fs = 2000
         Geofoni = 1
-        Num_sch_master = CStr(1)
+        Num_sch_master = "1"
         dist_tra_geofoni = 1
         shot_pos = 1
         Fs_running = 2000
@@ -1396,7 +1394,7 @@ fase_default:
     ''' data is changed even though they are passed ByVal.
     ''' </summary>
     Public Sub calcola_fft(ByVal inverse_FFT As Boolean, ByVal Re() As Single, ByVal im() As Single, ByVal N_samples As Long)
-        Dim n, nv2, nm1, npm, j, i, k, CharLen As Long
+        Dim n, nv2, nm1, npm, j, i, k As Long
         Dim sgn, L, m As Long
         Dim tr, ti, wr, wi, wpr, wpi, tmp_reel, tmp_imm As Single
         Dim fftlen As Integer
@@ -1498,7 +1496,6 @@ fase_default:
     ''' </summary>
     Public Sub mostra_cond_passivo(ByVal N_samples, ByVal Fs)
         Dim quanti, canali, camp As Integer
-        Dim rep As String
         Select Case language
             Case 0 'inglese
                 Form_base.Label_messaggi.Text = "RECEPTION"
