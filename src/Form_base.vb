@@ -298,7 +298,7 @@ Public Class Form_base
             Filename = OpenFileDialog1.FileName
             traccia_percorso = Filename
         Else
-            GoTo L0
+            GoTo fine_apertura
         End If
 
 
@@ -383,7 +383,7 @@ Public Class Form_base
         aggiorna_numero_canali()
         spettro_running = False
 
-L0:
+fine_apertura:
         Label_msg_centrale.Visible = False
 
     End Sub
@@ -651,7 +651,7 @@ L0:
         ' A one-byte reply returns that byte as the result.
         If Num_bytes = 1 Then
             Esito_Read_Nbytes = Data(0)
-            GoTo L2
+            GoTo fine_lettura
         End If
 
         ' Bytes 1 and 2 form a big-endian 16-bit value. For example 0x01, 0x2C gives 300. In
@@ -662,7 +662,7 @@ L0:
         Else
             Esito_Read_Nbytes = Data(0) * 256 + Data(1)
         End If
-L2:
+fine_lettura:
 
     End Sub
     Private Sub Read_Nbytes_RunWorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs) Handles Read_Nbytes.RunWorkerCompleted
@@ -1309,9 +1309,9 @@ L2:
 
     Private Sub TextBox_geofoni_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_geofoni.TextChanged
         ' A value outside the spinner's 1 to 48 range raises an error when assigned to Value, and
-        ' the handler jumps to L0. Geofoni already holds the typed number at that point. Writing
-        ' max_num_geofoni into the box fires this handler again with 48.
-        On Error GoTo L0
+        ' the handler jumps to fuori_range. Geofoni already holds the typed number at that point.
+        ' Writing max_num_geofoni into the box fires this handler again with 48.
+        On Error GoTo fuori_range
         If IsNumeric(TextBox_geofoni.Text) Then
 
             Geofoni = TextBox_geofoni.Text
@@ -1324,7 +1324,7 @@ L2:
         End If
 
         Exit Sub
-L0:
+fuori_range:
         TextBox_geofoni.Text = max_num_geofoni
 
     End Sub
