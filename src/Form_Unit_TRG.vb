@@ -98,8 +98,8 @@ Partial Public Class Form_Unit_TRG
     ''' </summary>
     Private Sub Check1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Check1.CheckedChanged
         Try
-            ' CheckState 1 is Checked. Indeterminate counts as disabled.
-            If Check1.CheckState = 1 Then
+            ' Indeterminate counts as disabled.
+            If Check1.CheckState = CheckState.Checked Then
                 Abilitaz_unita(sender.text) = True
             Else : Abilitaz_unita(sender.text) = False
             End If
