@@ -366,7 +366,7 @@ leggi_fase:
         fase_path = myDirectory + "\fase.txt"
         If (System.IO.File.Exists(fase_path) = True) Then
             Dim linee_fase() As String
-            linee_fase = System.IO.File.ReadAllLines(CStr(fase_path))
+            linee_fase = System.IO.File.ReadAllLines(fase_path)
             For camp As Integer = 0 To 255
                 fase(camp) = CInt(linee_fase(camp))
             Next camp
